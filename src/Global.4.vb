@@ -1,0 +1,10 @@
+Option Strict Off
+Option Explicit On 
+
+Imports System.Data.OleDb
+
+Partial Public Class [Global]
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+#End Region
+End Class

@@ -1,0 +1,29 @@
+Public Class OProgramu
+
+    Private Sub OProgramu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim Adr As String = Module1.InstalAdr & "\Ikon\ICO01.gif"
+        ' Image.FromFile throws if the icon file is missing, and the file stays locked until this
+        ' image is disposed.
+        pBox.Image = Image.FromFile(Adr)
+
+        lblVerze.Text = "Verze programu :  " & Module1.VerzeProgramu
+        lblVyroba.Text = "Microsoft Visual Basic .NET "
+        lblVyrobil.Text = "Copyright © 2006 Vyvojar.  All rights reserved."
+        lblRegCislo.Text = "Registrační kód :   " & CStr(Module1.RegistrCislo)
+
+    End Sub
+
+    Private Sub btOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btOK.Click
+        Me.Close()
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        ' The shell opens this address in the default browser, and the mailto link below opens the
+        ' default mail client.
+        Diagnostics.Process.Start("http://vyvojar.example")
+    End Sub
+
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        Diagnostics.Process.Start("mailto:autor@vyvojar.example")
+    End Sub
+End Class
