@@ -1,7 +1,7 @@
 Public Class OProgramu
 
     Private Sub OProgramu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim Adr As String = Module1.InstalAdr & "\Ikon\ICO01.gif"
+        Dim Adr As String = Module1.InstalAdr & "/Ikon/ICO01.gif"
         ' Image.FromFile throws if the icon file is missing, and the file stays locked until this
         ' image is disposed.
         pBox.Image = Image.FromFile(Adr)

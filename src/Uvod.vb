@@ -58,7 +58,7 @@ Partial Public Class Uvod
         Obdobi = DsStart1.TabStart1.Rows(0)("T20").ToString
         ObdobiK = DsStart1.TabStart1.Rows(0)("T30").ToString
 
-        AdrEs = InstalAdr & "\Images\image1.jpg"
+        AdrEs = InstalAdr & "/Images/image1.jpg"
         pBox.Image = Image.FromFile(AdrEs)
 
         lbVerze.Text = VerzeProgramu
