@@ -7,7 +7,7 @@ Imports Telefon_Detail
 ''' <summary>
 ''' Runs the program as its user does: Uvod.Main on a thread of its own, the main window open,
 ''' and every modal window that a step opens answered in turn: a message box by the button of
-''' Odpoved (Yes or OK when it is Nothing), any other window by the next of the steps queued.
+''' Odpoved (Yes or OK when there is none such), any other window by the next of the steps queued.
 ''' </summary>
 Public Module Program
     Public ReadOnly Zpravy As New List(Of String)
@@ -18,6 +18,7 @@ Public Module Program
     Private hodiny As System.Windows.Forms.Timer
     Private vlakno As Thread
     Private chybaKroku As Exception
+    Private predano As Boolean
 
     Public ReadOnly Property Slozka As String
         Get
@@ -25,29 +26,64 @@ Public Module Program
         End Get
     End Property
 
-    ''' <summary>Starts the program once, answering the start's windows with the given steps.</summary>
-    Public Sub Spust(ParamArray prvni As Action(Of Form)())
+    ''' <summary>
+    ''' Starts the program once, as a new install: the first-run setup saves the billing days 5
+    ''' and 7 in Ostatni and closes the Global form.
+    ''' </summary>
+    Public Sub Spust()
         If vlakno IsNot Nothing Then Return
-        For Each k In prvni
-            kroky.Enqueue(k)
+        kroky.Enqueue(Sub(f)
+                          frmOstatni.nmUP.Value = 5
+                          frmOstatni.nmUPK.Value = 7
+                          frmOstatni.btUlozDen.PerformClick()
+                      End Sub)
+        kroky.Enqueue(Zavri)
+        Otevri()
+    End Sub
+
+    ''' <summary>
+    ''' Ends the program by its menu. Mono's Application.Exit disposes every window, Module1's
+    ''' too, so this is the last thing a test run does with the program's windows.
+    ''' </summary>
+    Public Sub Ukonci()
+        Na(Sub() frmHlavni.KonecP.PerformClick())
+        Dim konec = Date.Now.AddSeconds(30)
+        While Application.OpenForms.Count > 0
+            If Date.Now > konec Then Throw New TimeoutException("Program neskončil")
+            Thread.Sleep(100)
+        End While
+        ' Module1's windows that were not open then are left to the finalizer too.
+        For Each pole In GetType(Uvod).Assembly.GetType("Telefon_Detail.Module1").GetFields()
+            Dim okno = TryCast(pole.GetValue(Nothing), Form)
+            If okno IsNot Nothing Then GC.SuppressFinalize(okno)
         Next
+    End Sub
+
+    ''' <summary>Deactivates the splash, as Windows does when the next window opens.</summary>
+    Public Sub Predej(uvod As Uvod)
+        GetType(Uvod).GetMethod("OnDeactivate", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(uvod, {EventArgs.Empty})
+    End Sub
+
+    Private Sub Otevri()
         vlakno = New Thread(AddressOf Beh)
         vlakno.SetApartmentState(ApartmentState.STA)
         vlakno.IsBackground = True
         vlakno.Start()
         Dim konec = Date.Now.AddSeconds(60)
-        While Not (frmHlavni.IsHandleCreated AndAlso frmHlavni.Visible AndAlso kroky.Count = 0)
+        Do
             If Date.Now > konec Then Throw New TimeoutException("Hlavní okno se neotevřelo")
             Thread.Sleep(100)
-        End While
-        Na(Sub() Application.DoEvents())
+        Loop Until frmHlavni.IsHandleCreated AndAlso frmHlavni.Visible AndAlso kroky.Count = 0
     End Sub
 
     Private Sub Beh()
+        videne.Clear()
+        predano = False
         hodiny = New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler hodiny.Tick, AddressOf Tik
         hodiny.Start()
         Uvod.Main()
+        hodiny.Dispose()
     End Sub
 
     ''' <summary>Runs a user's action on the program's thread; its windows go to the steps.</summary>
@@ -74,20 +110,29 @@ Public Module Program
     End Sub
 
     Private Sub Tik(sender As Object, e As EventArgs)
+        ' The splash is deactivated by the first window after it, where Windows tells it so; Mono
+        ' does not deactivate a window that a modal dialog follows.
+        Dim uvod = Application.OpenForms.OfType(Of Uvod)().FirstOrDefault()
+        If Not predano AndAlso uvod IsNot Nothing AndAlso Not uvod.Visible AndAlso Application.OpenForms.Count > 1 Then
+            predano = True
+            Predej(uvod)
+        End If
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible OrElse Not f.Modal OrElse videne.Contains(f) OrElse f Is frmHlavni Then Continue For
             videne.Add(f)
+            ' Left to the finalizer, Mono's Form fails laying out its disposed owner at the exit.
+            GC.SuppressFinalize(f)
             AddHandler f.VisibleChanged, Sub() If Not f.Visible Then videne.Remove(f)
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If text IsNot Nothing Then
-                Zpravy.Add(f.Text & ": " & CStr(text.GetValue(f))) : Console.Error.WriteLine("ZPRAVA " & Zpravy.Last())
+                Zpravy.Add(f.Text & ": " & CStr(text.GetValue(f)))
                 Dim tlacitka = CType(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
                 Dim volba = tlacitka.FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.DialogResult = Odpoved)
                 If volba Is Nothing Then volba = tlacitka.First(Function(b) b IsNot Nothing AndAlso (b.DialogResult = DialogResult.Yes OrElse b.DialogResult = DialogResult.OK))
                 volba.PerformClick()
                 Continue For
             End If
-            Otevrene.Add(f.Name) : Console.Error.WriteLine("OKNO " & f.Name & " " & f.Text)
+            Otevrene.Add(f.Name)
             Dim krok As Action(Of Form) = Nothing
             SyncLock kroky
                 If kroky.Count > 0 Then krok = kroky.Dequeue()
