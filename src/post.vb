@@ -11,7 +11,7 @@ Module post
             If Klient Is Nothing Then Klient = New SmtpClient()
             Zprava = New MailMessage(frmRegistrace.txtEmail.Text, "registrace@vyvojar.example")
             Zprava.SubjectEncoding = System.Text.Encoding.UTF8
-            Zprava.BodyEncoding = System.Text.Encoding.UTF8
+            Zprava.BodyEncoding = New System.Text.UTF8Encoding(False)
             Zprava.Subject = "Registrace Telefon Detail"
             Zprava.Body = "Žádost o registraci programu Telefon Detail, verze " & VerzeProgramu & "." & vbCrLf & "Registrační soubor je v příloze."
             Priloha = New Attachment(frmRegistrace.CestaReg)
