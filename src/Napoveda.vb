@@ -10,7 +10,8 @@ Public Class Napoveda
             "Výpisy Telefónica O2 - Kompletní výpis do 30.10.2005: načte kompletní měsíční výpis (*.csv) ve tvaru platném do 30. 10. 2005." & vbCrLf & _
             "Výpisy Telefónica O2 - Neúplný měsíční výpis: načte výpis za část měsíce (*.csv)." & vbCrLf & _
             "Výpis Karneval: načte výpis služby Karneval (*.txt)." & vbCrLf & _
-            "Výpis UPC - s počtem provol.jednotek / bez počtu provol.jednotek: načte výpis UPC (*.txt)." & vbCrLf & _
+            "Výpis UPC - Výpis UPC s počtem provol.jednotek: načte výpis UPC s počtem provolaných jednotek (*.txt)." & vbCrLf & _
+            "Výpis UPC - Výpis UPC bez počtu provol.jednotek: načte výpis UPC bez počtu provolaných jednotek (*.txt)." & vbCrLf & _
             "Načtené hovory se zobrazí v okně výpisu. V něm nabídka Rozúčtování - Rozúčtování hovorů ukáže hovory soukromé, služební, nezpoplatňované a nenalezené a rozdělení stálých plateb; sestavu lze vytisknout. Číslo z karty Nenalezené lze přidat do seznamu kontaktů nebo vyhledat na internetu. Nabídka Tisk vytiskne výpis hovorů. Tisk je možný jen v registrované verzi." & vbCrLf & _
             vbCrLf & _
             "DATABÁZE KONTAKTŮ" & vbCrLf & _
@@ -39,7 +40,7 @@ Public Class Napoveda
             "O programu: verze programu a registrační kód. Nápověda: tento text. Změny ve verzi: přehled změn v této verzi." & vbCrLf & _
             vbCrLf & _
             "KONEC" & vbCrLf & _
-            "Konec programu: uloží nastavení a ukončí program."
+            "Konec progarmu: uloží nastavení a ukončí program."
         txtNapoveda.SelectionStart = 0
         txtNapoveda.SelectionLength = 0
     End Sub
