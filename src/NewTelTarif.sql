@@ -141,7 +141,7 @@ CREATE TABLE TEucet (
 );
 INSERT INTO TEucet (C1, Nazev, Platba, Popis, T1)
 VALUES
- (0, 'E-účet', 0, 'Vyúčtování elektronickou poštou', '-'),
+ (0, 'E-účet bez výpisu', 0, 'Vyúčtování elektronickou poštou', '-'),
  (0, 'E-účet s výpisem', 25, 'Vyúčtování s podrobným výpisem hovorů elektronickou poštou', '-');
 
 -- Rented telephones; T1 "V" = including maintenance, "B" = without.
