@@ -98,7 +98,7 @@ Public Class Adresar
                 Me.Text = System.IO.Directory.GetCurrentDirectory()
             Case Else
 
-                Directory.SetCurrentDirectory(Directory.GetCurrentDirectory & "\" & FoldersList.Text)
+                Directory.SetCurrentDirectory(Path.Combine(Directory.GetCurrentDirectory, FoldersList.Text))
                 Me.Text = System.IO.Directory.GetCurrentDirectory()
         End Select
 

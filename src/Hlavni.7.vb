@@ -191,6 +191,8 @@ Partial Public Class Hlavni
 
             BindingContext(DsTelSeznam1, "TelData").AddNew()
             BindingContext(DsTelSeznam1, "TelData").Position = 0
+            ' Mono ends the edit only when the position moves, so it is ended here for every row.
+            BindingContext(DsTelSeznam1, "TelData").EndCurrentEdit()
             ' The row just added by AddNew is addressed as the last row, Count - 1; with 5 rows
             ' bound, pos is 4.
             pos = BindingContext(DsTelSeznam1, "TelData").Count - 1
@@ -256,7 +258,7 @@ Partial Public Class Hlavni
         Dim ZalCestnew, UrcCestujSoubor As String
 
         'zalozni verze puvodniho souboru z nove verze pred zalohami
-        UrcCestujSoubor = InstalAdr & "\teltabnew.old"
+        UrcCestujSoubor = InstalAdr & "\TelTabNew.old"
         ZalCestnew = InstalAdr & "\TelTabNew.mdb"
 
         If File.Exists(UrcCestujSoubor) Then
