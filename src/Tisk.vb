@@ -64,6 +64,7 @@ Public Class Tisk
             PosledniStrana = False
             ' Apply the settings from page setup to this run.
             PrintDocument1.DefaultPageSettings = PrintPageSettings
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' Mono leaves the last preview's or print's controller on the document
             PrintPreviewDialog1.Document = PrintDocument1
             ' The preview calls PrintPage repeatedly until HasMorePages is False, so the counters
             ' above are used up during this call.
@@ -82,6 +83,7 @@ Public Class Tisk
             cF = 0
             PosledniStrana = False
             PrintDocument1.DefaultPageSettings = PrintPageSettings
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' Mono leaves the last preview's or print's controller on the document
             PrintDialog1.Document = PrintDocument1
             Dim myResult As DialogResult
             myResult = PrintDialog1.ShowDialog()

@@ -62,6 +62,7 @@ Public Class Vypis
             ' Preview and print both copy the settings edited in page setup. A must be 0 first, or
             ' a second run would start where the last one stopped.
             PrintDocument1.DefaultPageSettings = PrintPageSettings
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' Mono leaves the last preview's or print's controller on the document
             PrintPreviewDialog1.Document = PrintDocument1
             PrintPreviewDialog1.ShowDialog()
         Catch ex As Exception
@@ -77,6 +78,7 @@ Public Class Vypis
             ' Starts a fresh job at the first row, even if a preview already ran.
             A = 0
             PrintDocument1.DefaultPageSettings = PrintPageSettings
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' Mono leaves the last preview's or print's controller on the document
             PrintDialog1.Document = PrintDocument1
             Dim vysledek As DialogResult
             vysledek = PrintDialog1.ShowDialog
