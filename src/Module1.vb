@@ -2832,8 +2832,9 @@ Module Module1
             Zarovnani = PoleCena(PP1)
             Zarovnani2 = PoleDelka(PP1)
             PMDatum1 = PoleDruh(PP1)
-            ' PoleDruh needs at least five characters for this Substring.
-            PMDatum1 = PMDatum1.Substring(0, 5)
+            ' PoleDruh needs at least five characters for this Substring. Trim drops the LF that a
+            ' CR LF line end leaves before the type of every line after the first.
+            PMDatum1 = PMDatum1.Trim.Substring(0, 5)
             Volany = PoleDatum(PP1)
 
             Rozdil = DateTime.Parse("00:00:00")

@@ -151,7 +151,9 @@ Public Class Rozuctovani
 
         frmKarta.ShowDialog()
 
-        frmVypis.Close()
+        ' The statement window is under this dialog and so disabled, and Mono drops a Close of a
+        ' disabled window; a DialogResult ends its ShowDialog once this dialog is closed.
+        frmVypis.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub LViewNz_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LViewNz.SelectedIndexChanged
