@@ -380,7 +380,7 @@ Partial Public Class Hlavni
     End Sub
 
     Private Sub mnSeznam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnSeznam.Click
-        CurDir(CChar(InstalAdr))
+        ChDir(InstalAdr)
         frmSeznam.ShowDialog()
     End Sub
 

@@ -204,6 +204,7 @@ Public Class Karta
         ' only while the bound list shows every row of TelData in table order.
         Me.BindingContext(frmHlavni.DsTelSeznam1, "TelData").AddNew()
         Me.BindingContext(frmHlavni.DsTelSeznam1, "TelData").Position = 0
+        Me.BindingContext(frmHlavni.DsTelSeznam1, "TelData").EndCurrentEdit() ' Mono ends no edit when Position stays 0 (an empty list).
         Dim Zaznam As Integer = Me.BindingContext(frmHlavni.DsTelSeznam1, "TelData").Count - 1
 
         frmHlavni.DsTelSeznam1.TelData.Rows(Zaznam).Item("Nazev") = txtNazev.Text
@@ -233,6 +234,9 @@ Public Class Karta
         ' with its changes pending.
         Try
             frmHlavni.DATelSeznam.Update(frmHlavni.DsTelSeznam1)
+            ' Reads the rows back, so the new row holds the ID the database gave it.
+            frmHlavni.DsTelSeznam1.Clear()
+            frmHlavni.DATelSeznam.Fill(frmHlavni.DsTelSeznam1)
 
         Catch ex As Exception
             MsgBox(ex.ToString)
