@@ -292,6 +292,7 @@ Partial Public Class DsTelSeznam
             MyBase.Columns.Add(Me.columnWWW)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AutoIncrement = true
+            Me.columnID.AutoIncrementSeed = 1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
         End Sub

@@ -7,7 +7,7 @@
 -- texts the program itself writes for that, the line is a "Telefonní linka", VAT 19 %.
 
 CREATE TABLE TUlozeni1 (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     nC1I REAL,
     nC1T REAL,
     nCisloDPH REAL,
@@ -41,7 +41,7 @@ VALUES (0, 0, 0, 0, 0, 'Telefonní linka', 0,
         'Nezadáno', 'Nezadáno');
 
 CREATE TABLE TUlozeni2 (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     nCenaINaDoma REAL,
     nCenaMobil REAL,
     nCenaNajmu REAL,
@@ -91,7 +91,7 @@ VALUES (0, 0, 0, 0, 0,
         'Nezadáno');
 
 CREATE TABLE TUlozeni3 (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     nCenaInfolimit REAL,
     nCenaMemobox REAL,
     nCenaOmezeni REAL,
@@ -134,7 +134,7 @@ VALUES (0, 0, 0, 0, 0,
         '-');
 
 CREATE TABLE TUlozeni4 (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     nARPomer BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     nCenaADSL REAL,
     nCenaPoplatky1 REAL,

@@ -14,7 +14,7 @@
 -- the last field of each layout the last one the parsers read, and the first field of the
 -- incomplete-month layout its date.
 CREATE TABLE TPocetSlov (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     PocetSlovNaRadku SMALLINT,
     TelCisloNaRadku SMALLINT
 );
@@ -22,7 +22,7 @@ INSERT INTO TPocetSlov (PocetSlovNaRadku, TelCisloNaRadku) VALUES (13, 5);
 
 -- Tariffs of a "Telefonní linka". T1T is the name of the Přátelé service.
 CREATE TABLE TTelefonL (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     AktivniInfolimit BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     AktivniPratele BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     AktivniSmerovani BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
@@ -63,7 +63,7 @@ VALUES
 
 -- Tariffs of a "Digitální linka ISDN" (Infolimit and směrování are not offered there).
 CREATE TABLE TTelefonI (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     AktivniInfolimit BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     AktivniPratele BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     AktivniSmerovani BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
@@ -101,7 +101,7 @@ VALUES
 
 -- Tariffs of a "Kabelová linka" (Karneval); CisloCele = free minutes a month.
 CREATE TABLE TTelefonK (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     C1T REAL,
     CenaT REAL,
     CisloCele INT,
@@ -119,7 +119,7 @@ VALUES
 
 -- Internet access; T1I is the kind of access.
 CREATE TABLE TInternet (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     NazevI VARCHAR(50),
     CenaI REAL,
     PopisI VARCHAR(150),
@@ -132,7 +132,7 @@ VALUES
  ('Vytáčené připojení', 0, 'Platba za minuty připojení', 'Dial-up');
 
 CREATE TABLE TEucet (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     C1 REAL,
     Nazev VARCHAR(50),
     Platba REAL,
@@ -146,7 +146,7 @@ VALUES
 
 -- Rented telephones; T1 "V" = including maintenance, "B" = without.
 CREATE TABLE TPristroj (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     C1 REAL,
     Cas VARCHAR(50),
     Nazev VARCHAR(50),
@@ -160,7 +160,7 @@ VALUES
  (0, 'měsíčně', 'Telefonní přístroj s displejem', 45, 'Přístroj s displejem bez údržby', 'B');
 
 CREATE TABLE TBalicekPevna (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     NazevB VARCHAR(50),
     CenaB REAL,
     PopisB VARCHAR(150)
@@ -171,7 +171,7 @@ VALUES
  ('Pevná 300', 249, '300 minut do pevných sítí');
 
 CREATE TABLE TBalicekMobil (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     NazevB VARCHAR(50),
     CenaB REAL,
     PopisB VARCHAR(150)
@@ -182,7 +182,7 @@ VALUES
  ('Mobil 60', 280, '60 minut do mobilních sítí');
 
 CREATE TABLE TBalicekZahr (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     NazevB VARCHAR(50),
     CenaB REAL,
     PopisB VARCHAR(150)
@@ -193,7 +193,7 @@ VALUES
  ('Zahraničí 60', 220, '60 minut do zemí Evropské unie');
 
 CREATE TABLE [TBalicek INaDoma] (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     NazevB VARCHAR(50),
     CenaB REAL,
     PopisB VARCHAR(150)
@@ -205,7 +205,7 @@ VALUES
 
 -- Call barring; Poplatek on a "Telefonní linka", CisloD on other lines.
 CREATE TABLE TOmezeni (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     CisloC SMALLINT,
     CisloD REAL,
     Nazev VARCHAR(50),
@@ -222,7 +222,7 @@ VALUES
 
 -- Voice mail; C2 of the first row is the price of the ISDN Box on other lines.
 CREATE TABLE TMemobox (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     C1 REAL,
     C2 REAL,
     Nazev VARCHAR(50),
@@ -239,7 +239,7 @@ VALUES
 
 -- VAT rates; Velikost in per cent, Koeficient multiplies net prices.
 CREATE TABLE TDPH (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     C1 REAL,
     Koeficient REAL,
     Nazev VARCHAR(50),

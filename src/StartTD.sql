@@ -7,7 +7,7 @@
 -- RegCislo + RegKod + 3*CCele + 6*CDesetinne (= 0) is not 1000000, so no registration key.
 -- T20 and T30 are the billing start days (day numbers as text).
 CREATE TABLE TabStart1 (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     CCele SMALLINT,
     CDesetinne REAL,
     DatumSpusteni DATETIME,

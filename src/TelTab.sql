@@ -4,7 +4,7 @@
 -- The OleDb stand-in (stubs/OleDb.vb) creates TelTab.mdb, an SQLite file, from this script
 -- when the file is missing. KódSS is text "1" to "4" (1 and 4 = služební).
 CREATE TABLE TelData (
-    TelDataID INTEGER PRIMARY KEY,
+    TelDataID INTEGER PRIMARY KEY AUTOINCREMENT,
     NázevFirmy VARCHAR(50),
     Adresa VARCHAR(255),
     Město VARCHAR(50),

@@ -3,7 +3,7 @@
 -- when the file is missing. KodSS is a Jet Yes/No field: never NULL (a NULL is stored as 0,
 -- No), True = služební, False = soukromé.
 CREATE TABLE TelData (
-    ID INTEGER PRIMARY KEY,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
     Nazev VARCHAR(50),
     Adresa VARCHAR(50),
     Mesto VARCHAR(50),

@@ -119,14 +119,16 @@ Public Module Program
         End If
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible OrElse Not f.Modal OrElse videne.Contains(f) OrElse f Is frmHlavni Then Continue For
+            Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dim tlacitka = If(text Is Nothing, Nothing, CType(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button()))
+            ' A message box gets its buttons when it is first laid out: answer it at a later tick.
+            If text IsNot Nothing AndAlso (tlacitka Is Nothing OrElse tlacitka.All(Function(b) b Is Nothing)) Then Continue For
             videne.Add(f)
             ' Left to the finalizer, Mono's Form fails laying out its disposed owner at the exit.
             GC.SuppressFinalize(f)
             AddHandler f.VisibleChanged, Sub() If Not f.Visible Then videne.Remove(f)
-            Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If text IsNot Nothing Then
                 Zpravy.Add(f.Text & ": " & CStr(text.GetValue(f)))
-                Dim tlacitka = CType(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
                 Dim volba = tlacitka.FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.DialogResult = Odpoved)
                 If volba Is Nothing Then volba = tlacitka.First(Function(b) b IsNot Nothing AndAlso (b.DialogResult = DialogResult.Yes OrElse b.DialogResult = DialogResult.OK))
                 volba.PerformClick()
