@@ -15,6 +15,7 @@ Partial Public Class Uvod
     End Sub
 
     Private stepA As Integer
+    Private deaktivovano As Boolean ' Mono sends the hidden splash no Deactivate
 
     Private Sub Uvod_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         InstalAdr = System.Windows.Forms.Application.StartupPath
@@ -91,10 +92,12 @@ Partial Public Class Uvod
             Timer1.Stop()
             stepA = 0
             Me.Visible = False
+            If Not deaktivovano Then OnDeactivate(EventArgs.Empty)
 
             ' The timer is already stopped, so the blocking ShowDialog cannot re-enter this
             ' handler.
             Module1.frmHlavni.ShowDialog()
+            End ' Application.Exit leaves Mono's loop of the hidden splash waiting
         End If
     End Sub
 
@@ -102,6 +105,7 @@ Partial Public Class Uvod
     ''' This runs on every deactivation, and each run adds one to the count and saves.
     ''' </summary>
     Protected Overrides Sub OnDeactivate(ByVal e As System.EventArgs)
+        deaktivovano = True
         PocetSpusteni = PocetSpusteni + 1
         DsStart1.TabStart1.Rows(0)("PocetSpusteni") = PocetSpusteni
         ' The label shows the previous start because today's date is saved only here.

@@ -18,7 +18,6 @@ Public Module Program
     Private hodiny As System.Windows.Forms.Timer
     Private vlakno As Thread
     Private chybaKroku As Exception
-    Private predano As Boolean
 
     Public ReadOnly Property Slozka As String
         Get
@@ -27,41 +26,20 @@ Public Module Program
     End Property
 
     ''' <summary>
-    ''' Starts the program once, as a new install: the first-run setup saves the billing days 5
-    ''' and 7 in Ostatni and closes the Global form.
+    ''' Starts the program once, by default as a new install: the first-run setup saves the
+    ''' billing days 5 and 7 in Ostatni and closes the Global form.
     ''' </summary>
-    Public Sub Spust()
+    Public Sub Spust(Optional nova As Boolean = True)
         If vlakno IsNot Nothing Then Return
-        kroky.Enqueue(Sub(f)
-                          frmOstatni.nmUP.Value = 5
-                          frmOstatni.nmUPK.Value = 7
-                          frmOstatni.btUlozDen.PerformClick()
-                      End Sub)
-        kroky.Enqueue(Zavri)
+        If nova Then
+            kroky.Enqueue(Sub(f)
+                              frmOstatni.nmUP.Value = 5
+                              frmOstatni.nmUPK.Value = 7
+                              frmOstatni.btUlozDen.PerformClick()
+                          End Sub)
+            kroky.Enqueue(Zavri)
+        End If
         Otevri()
-    End Sub
-
-    ''' <summary>
-    ''' Ends the program by its menu. Mono's Application.Exit disposes every window, Module1's
-    ''' too, so this is the last thing a test run does with the program's windows.
-    ''' </summary>
-    Public Sub Ukonci()
-        Na(Sub() frmHlavni.KonecP.PerformClick())
-        Dim konec = Date.Now.AddSeconds(30)
-        While Application.OpenForms.Count > 0
-            If Date.Now > konec Then Throw New TimeoutException("Program neskončil")
-            Thread.Sleep(100)
-        End While
-        ' Module1's windows that were not open then are left to the finalizer too.
-        For Each pole In GetType(Uvod).Assembly.GetType("Telefon_Detail.Module1").GetFields()
-            Dim okno = TryCast(pole.GetValue(Nothing), Form)
-            If okno IsNot Nothing Then GC.SuppressFinalize(okno)
-        Next
-    End Sub
-
-    ''' <summary>Deactivates the splash, as Windows does when the next window opens.</summary>
-    Public Sub Predej(uvod As Uvod)
-        GetType(Uvod).GetMethod("OnDeactivate", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(uvod, {EventArgs.Empty})
     End Sub
 
     Private Sub Otevri()
@@ -78,7 +56,6 @@ Public Module Program
 
     Private Sub Beh()
         videne.Clear()
-        predano = False
         hodiny = New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler hodiny.Tick, AddressOf Tik
         hodiny.Start()
@@ -110,13 +87,6 @@ Public Module Program
     End Sub
 
     Private Sub Tik(sender As Object, e As EventArgs)
-        ' The splash is deactivated by the first window after it, where Windows tells it so; Mono
-        ' does not deactivate a window that a modal dialog follows.
-        Dim uvod = Application.OpenForms.OfType(Of Uvod)().FirstOrDefault()
-        If Not predano AndAlso uvod IsNot Nothing AndAlso Not uvod.Visible AndAlso Application.OpenForms.Count > 1 Then
-            predano = True
-            Predej(uvod)
-        End If
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible OrElse Not f.Modal OrElse videne.Contains(f) OrElse f Is frmHlavni Then Continue For
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)

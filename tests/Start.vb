@@ -1,3 +1,6 @@
+Imports System.IO
+Imports System.Threading
+Imports Mono.Data.Sqlite
 Imports Telefon_Detail
 
 ''' <summary>Jobs 1 and 19: the start of a new install and the billing days.</summary>
@@ -42,33 +45,75 @@ Public Class Start
     End Sub
 End Class
 
-''' <summary>Job 24: the exit saves the settings, and the next start reads them.</summary>
+''' <summary>
+''' Job 24: "Konec progarmu" and the main window's close box save the settings and end the
+''' process. The program runs in a process of its own, on a new install beside this run's: the
+''' runner started there with a step of Podproces, which passes only if the process ends first.
+''' </summary>
 Public Class Konec
-    Public Sub New()
-        Program.Spust()
+    <Fact>
+    Public Sub KonecAZavreniOknaUloziNastaveniAUkonciProces()
+        Dim instalace = Path.Combine(Path.GetTempPath(), "telefon-detail-konec")
+        If Directory.Exists(instalace) Then Directory.Delete(instalace, True)
+        For Each podslozka In {"", "Images", "Ikon", "data"}
+            Directory.CreateDirectory(Path.Combine(instalace, podslozka))
+            For Each puvodni In Directory.GetFiles(Path.Combine(Program.Slozka, podslozka)).Where(Function(s) Not s.EndsWith(".mdb"))
+                File.Copy(puvodni, Path.Combine(instalace, podslozka, Path.GetFileName(puvodni)))
+            Next
+        Next
+        Podproces(instalace, "KonecProgramu")
+        Assert.Equal("1|" & Date.Today.ToString("yyyy-MM-dd"), Dotaz(instalace & "/StartTD.mdb", "SELECT PocetSpusteni || '|' || substr(DatumSpusteni, 1, 10) FROM TabStart1"))
+        Assert.Equal("Poplatek za zkoušku", Dotaz(instalace & "/NZaklad.mdb", "SELECT nNazevPoplatky1 FROM TUlozeni4"))
+        Podproces(instalace, "ZavreniOkna")
+        Assert.Equal("2", Dotaz(instalace & "/StartTD.mdb", "SELECT PocetSpusteni FROM TabStart1"))
     End Sub
 
+    Private Shared Sub Podproces(instalace As String, krok As String)
+        Dim psi As New ProcessStartInfo("mono", "xunit.console.exe Tests.dll -noappdomain -method Telefon_Detail.Tests.Podproces." & krok) With {
+            .WorkingDirectory = instalace, .UseShellExecute = False, .RedirectStandardOutput = True}
+        Using p = Process.Start(psi)
+            Dim vystup = p.StandardOutput.ReadToEndAsync()
+            If Not p.WaitForExit(120000) Then p.Kill()
+            p.WaitForExit()
+            Assert.True(p.ExitCode = 0, krok & ": " & vystup.Result)
+        End Using
+    End Sub
+
+    Private Shared Function Dotaz(databaze As String, sql As String) As String
+        Using c As New SqliteConnection("Data Source=" & databaze), p As New SqliteCommand(sql, c)
+            c.Open()
+            Return CStr(p.ExecuteScalar())
+        End Using
+    End Function
+End Class
+
+''' <summary>
+''' Steps of Konec, each run by it in a process of its own (tests/run leaves them out): a user's
+''' exit, after which the program must have ended the process within 30 seconds.
+''' </summary>
+<Trait("Beh", "Podproces")>
+Public Class Podproces
+    ''' <summary>A new install's first start, a setting changed, "Konec progarmu".</summary>
     <Fact>
-    Public Sub KonecUloziNastaveniProDalsiStart()
-        Dim dny = Obdobi
+    Public Sub KonecProgramu()
+        Program.Spust()
         Program.Na(Sub() NazevPoplatky1 = "Poplatek za zkoušku")
-        Program.Ukonci()
-        NazevPoplatky1 = "" : Obdobi = ""
-        Dim pocet As Integer
-        Using u As New Uvod()
-            u.StartAplikace()
-            pocet = CInt(u.lblPocetSpusteni.Text)
-            Assert.False(PS)
-            Program.Predej(u)
-        End Using
-        Using u As New Uvod()
-            u.StartAplikace()
-            Assert.Equal(pocet + 1, CInt(u.lblPocetSpusteni.Text))
-        End Using
-        Assert.Equal(dny, Obdobi)
-        Using h As New Hlavni()
-            GetType(Hlavni).GetMethod("StartHlavni", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(h, Nothing)
-        End Using
-        Assert.Equal("Poplatek za zkoušku", NazevPoplatky1)
+        Program.Na(Sub() frmHlavni.KonecP.PerformClick())
+        Thread.Sleep(30000)
+        Throw New TimeoutException("Program neskončil")
+    End Sub
+
+    ''' <summary>The next start: the splash shows the first start, the settings are read back; then the close box.</summary>
+    <Fact>
+    Public Sub ZavreniOkna()
+        Program.Spust(False)
+        Program.Na(Sub()
+                       Dim uvod = Application.OpenForms.OfType(Of Uvod)().Single()
+                       Assert.Equal({"1", CStr(Date.Today)}, {uvod.lblPocetSpusteni.Text, uvod.lblDatum.Text})
+                   End Sub)
+        Assert.Equal({"5", "Poplatek za zkoušku"}, {Obdobi, NazevPoplatky1})
+        Program.Na(Sub() frmHlavni.Close())
+        Thread.Sleep(30000)
+        Throw New TimeoutException("Program neskončil")
     End Sub
 End Class
