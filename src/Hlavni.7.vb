@@ -12,6 +12,7 @@ Partial Public Class Hlavni
     ''' shown, and btUloz offered instead of btUlozOpravu.
     ''' </summary>
     Private Sub mnPridej_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnPridej.Click
+        ChDir(InstalAdr)
         frmKarta.txtDIC.ReadOnly = False
         frmKarta.txtICO.ReadOnly = False
         frmKarta.txtMesto.ReadOnly = False

@@ -234,6 +234,9 @@ Public Class Karta
         ' with its changes pending.
         Try
             frmHlavni.DATelSeznam.Update(frmHlavni.DsTelSeznam1)
+            ' Reads the rows back, so the new row holds the ID the database gave it.
+            frmHlavni.DsTelSeznam1.Clear()
+            frmHlavni.DATelSeznam.Fill(frmHlavni.DsTelSeznam1)
 
         Catch ex As Exception
             MsgBox(ex.ToString)

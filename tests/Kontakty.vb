@@ -7,7 +7,7 @@ Public Class Kontakty
     End Sub
 
     ''' <summary>A step for the card: fills its name and numbers and presses the given save button.</summary>
-    Private Shared Function Karta(nazev As String, t1 As String, t2 As String, Optional oprava As Boolean = False) As Action(Of Form)
+    Friend Shared Function Karta(nazev As String, t1 As String, t2 As String, Optional oprava As Boolean = False) As Action(Of Form)
         Return Sub(f)
                    frmKarta.txtNazev.Text = nazev
                    frmKarta.txtT1.Text = t1
@@ -17,14 +17,14 @@ Public Class Kontakty
     End Function
 
     ''' <summary>The contact as TelTabNew.mdb holds it, read anew through the program's adapter.</summary>
-    Private Shared Function Ulozena(nazev As String) As DsTelSeznam.TelDataRow
+    Friend Shared Function Ulozena(nazev As String) As DsTelSeznam.TelDataRow
         Dim ds As New DsTelSeznam()
         Program.Na(Sub() frmHlavni.DATelSeznam.Fill(ds))
         Return ds.TelData.Rows.Cast(Of DsTelSeznam.TelDataRow)().FirstOrDefault(Function(r) r.Nazev = nazev)
     End Function
 
     ''' <summary>Marks the contact in the open list and presses one of its buttons.</summary>
-    Private Shared Sub Tlacitko(nazev As String, tlacitko As Button)
+    Friend Shared Sub Tlacitko(nazev As String, tlacitko As Button)
         frmSeznam.LViewSeznam.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = nazev).Focused = True
         tlacitko.PerformClick()
     End Sub

@@ -1,8 +1,13 @@
 Imports System.IO
+Imports Karty = Telefon_Detail.Tests.Kontakty
 Imports Mono.Data.Sqlite
 Imports Telefon_Detail
 
-''' <summary>Jobs 20-22 (Práce s daty): backup, restore, the version-10 import and its undo.</summary>
+''' <summary>
+''' Jobs 20-22 (Práce s daty): backup, restore, the version-10 import and its undo; the backup
+''' first, on the files of a new install.
+''' </summary>
+<TestCaseOrderer("Telefon_Detail.Tests.Poradi", "Tests")>
 Public Class PraceSDaty
     Public Sub New()
         Program.Spust()
@@ -55,16 +60,27 @@ Public Class PraceSDaty
         Assert.Equal(pred, Kontakty())
     End Sub
 
+    ''' <summary>
+    ''' On a new install's files the backup writes all five, "Přidat nový záznam" after the folder
+    ''' picker saves at once, and the restore brings back the days and a card deleted since; a card
+    ''' added after the restore (the database numbers it anew) can be edited and deleted.
+    ''' </summary>
     <Fact>
-    Public Sub ZalohaDoSlozkyAObnovaVratiPozdejsiZmenu()
-        ' The backup copies TelTabNew.old too, which only an earlier import leaves behind.
-        If Not File.Exists(Program.Slozka & "/TelTabNew.old") Then File.Copy(Program.Slozka & "/TelTabNew.mdb", Program.Slozka & "/TelTabNew.old")
+    Public Sub NovaInstalaceSeZalohujeAObnovaVratiPozdejsiZmenu()
+        Program.Na(Sub() frmHlavni.mnPridej.PerformClick(), Karty.Karta("Firma Záloha s.r.o.", "920000001", ""))
         Dim cil = NovaSlozka("zaloha")
         Dim dny = Obdobi
         Program.Na(Sub() frmHlavni.mnZaloha.PerformClick(), Vyber(cil))
         Dim zaloha = cil & "/Zaloha Telefon Detail"
         Assert.Equal({"zalInfo.ztb", "zalNZaklad.ztb", "zalStartTD.ztb", "zalTelTabNew.ztb", "zalTelTabNewOld.ztb"},
                      Directory.GetFiles(zaloha).Select(Function(s) Path.GetFileName(s)).OrderBy(Function(s) s, StringComparer.Ordinal))
+        Program.Na(Sub() frmHlavni.mnPridej.PerformClick(), Karty.Karta("Firma Po záloze s.r.o.", "920000002", ""))
+        Assert.NotNull(Karty.Ulozena("Firma Po záloze s.r.o."))
+        Program.Na(Sub() frmHlavni.mnSeznam.PerformClick(),
+                   Sub(f)
+                       Karty.Tlacitko("Firma Záloha s.r.o.", frmSeznam.btSmaz)
+                       f.Close()
+                   End Sub)
         Program.Na(Sub() frmHlavni.mnOstatni.PerformClick(),
                    Sub(f)
                        frmOstatni.nmUP.Value = If(dny = "28", 27, 28)
@@ -74,6 +90,21 @@ Public Class PraceSDaty
         Program.Na(Sub() frmHlavni.mnObnova.PerformClick(), Vyber(zaloha))
         Assert.Contains("Obnova dat: Obnova dat byla úspěšně provedena", Program.Zpravy)
         Assert.Equal(dny, Obdobi)
+        Assert.NotNull(Karty.Ulozena("Firma Záloha s.r.o."))
+        Program.Na(Sub() frmHlavni.mnPridej.PerformClick(), Karty.Karta("Firma Po obnově s.r.o.", "920000003", ""))
+        Program.Na(Sub() frmHlavni.mnSeznam.PerformClick(),
+                   Sub(f)
+                       Karty.Tlacitko("Firma Po obnově s.r.o.", frmSeznam.btOprav)
+                       f.Close()
+                   End Sub,
+                   Karty.Karta("Firma Po obnově s.r.o.", "920000004", "", True))
+        Assert.Equal("920000004", Karty.Ulozena("Firma Po obnově s.r.o.").Telefon1)
+        Program.Na(Sub() frmHlavni.mnSeznam.PerformClick(),
+                   Sub(f)
+                       Karty.Tlacitko("Firma Po obnově s.r.o.", frmSeznam.btSmaz)
+                       f.Close()
+                   End Sub)
+        Assert.Null(Karty.Ulozena("Firma Po obnově s.r.o."))
     End Sub
 
     <Fact>
