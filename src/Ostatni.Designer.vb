@@ -54,7 +54,7 @@ Partial Class Ostatni
         Me.btVynuluj.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.btVynuluj.Location = New System.Drawing.Point(216, 22)
         Me.btVynuluj.Name = "btVynuluj"
-        Me.btVynuluj.Size = New System.Drawing.Size(54, 20)
+        Me.btVynuluj.Size = New System.Drawing.Size(54, 22)
         Me.btVynuluj.TabIndex = 1
         Me.btVynuluj.Text = "Vynuluj"
         '
@@ -218,7 +218,7 @@ Partial Class Ostatni
         Me.btUlozDen.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.btUlozDen.Location = New System.Drawing.Point(56, 136)
         Me.btUlozDen.Name = "btUlozDen"
-        Me.btUlozDen.Size = New System.Drawing.Size(54, 20)
+        Me.btUlozDen.Size = New System.Drawing.Size(54, 22)
         Me.btUlozDen.TabIndex = 4
         Me.btUlozDen.Text = "Ulož"
         '
@@ -257,7 +257,7 @@ Partial Class Ostatni
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Button1.Location = New System.Drawing.Point(160, 136)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(54, 20)
+        Me.Button1.Size = New System.Drawing.Size(54, 22)
         Me.Button1.TabIndex = 8
         Me.Button1.Text = "Zruš"
         '

@@ -44,7 +44,7 @@ Partial Public Class Tisk
         Me.LLVzhled.TabIndex = 0
         Me.LLVzhled.TabStop = True
         Me.LLVzhled.Text = "Vzhled stránky"
-        Me.LLVzhled.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LLVzhled.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'LLNahled
         '
@@ -55,7 +55,7 @@ Partial Public Class Tisk
         Me.LLNahled.TabIndex = 1
         Me.LLNahled.TabStop = True
         Me.LLNahled.Text = "Náhled stránky"
-        Me.LLNahled.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LLNahled.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'LLTisk
         '
@@ -66,7 +66,7 @@ Partial Public Class Tisk
         Me.LLTisk.TabIndex = 2
         Me.LLTisk.TabStop = True
         Me.LLTisk.Text = "Tisk stránky"
-        Me.LLTisk.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LLTisk.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PrintPreviewDialog1
         '

@@ -102,6 +102,7 @@ Public Class Tisk
     ''' the summary page. Positions are in hundredths of an inch, the unit of PageSettings.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not PrintDocument1.PrintController.IsPreview Then e.Graphics.PageUnit = GraphicsUnit.Point : e.Graphics.ResetTransform() : e.Graphics.ScaleTransform(0.72F, 0.72F) ' libgdiplus places a printer page's text in points, its lines in 1/100 inch
 
         Dim Pokracovani As Boolean = True
 

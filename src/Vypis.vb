@@ -92,6 +92,7 @@ Public Class Vypis
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not PrintDocument1.PrintController.IsPreview Then e.Graphics.PageUnit = GraphicsUnit.Point : e.Graphics.ResetTransform() : e.Graphics.ScaleTransform(0.72F, 0.72F) ' libgdiplus places a printer page's text in points, its lines in 1/100 inch
         Dim Okraje As Printing.Margins
         Dim B1 As Integer = 30
         Dim TiskX1, TiskY1, PrintAreaX, PrintAreaY, PaperX, PaperY As Integer

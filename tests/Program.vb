@@ -122,6 +122,17 @@ Public Module Program
         Next
     End Sub
 
+    ''' <summary>
+    ''' The columns in which a control, drawn as on the screen, shows something other than its
+    ''' background (the colour at okraj, okraj) inside a border of okraj pixels: its caption.
+    ''' </summary>
+    Public Function Popisek(c As Control, okraj As Integer) As List(Of Integer)
+        Using obraz As New Drawing.Bitmap(c.Width, c.Height)
+            c.DrawToBitmap(obraz, New Drawing.Rectangle(Drawing.Point.Empty, c.Size))
+            Return Enumerable.Range(okraj, c.Width - 2 * okraj).Where(Function(x) Enumerable.Range(okraj, c.Height - 2 * okraj).Any(Function(y) obraz.GetPixel(x, y) <> obraz.GetPixel(okraj, okraj))).ToList()
+        End Using
+    End Function
+
     ''' <summary>A step that closes the window it is given.</summary>
     Public ReadOnly Zavri As Action(Of Form) = Sub(f) f.Close()
 

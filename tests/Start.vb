@@ -27,6 +27,9 @@ Public Class Start
     Public Sub OstatniUloziDnyVynulujePocitadloAZavre()
         Program.Na(Sub() frmHlavni.mnOstatni.PerformClick(),
                    Sub(f)
+                       For Each tlacitko In {frmOstatni.btUlozDen, frmOstatni.Button1, frmOstatni.btVynuluj}
+                           Assert.True(Program.Popisek(tlacitko, 4).Count > 0, tlacitko.Text & ": popisek není vidět")
+                       Next
                        frmOstatni.nmUP.Value = 12
                        frmOstatni.nmUPK.Value = 20
                        frmOstatni.btUlozDen.PerformClick()

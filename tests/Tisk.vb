@@ -83,8 +83,8 @@ Public Class Tisk
     End Sub
 
     ''' <summary>
-    ''' Job 10: the call list prints on the printer, and a preview after the print still renders
-    ''' its page.
+    ''' Job 10: the call list prints on the printer, its right columns (Cena, Skuteč. délka) and
+    ''' totals too, and a preview after the print still renders its page.
     ''' </summary>
     <Fact>
     Public Sub VypisHovoruSeVytiskneANahledne()
@@ -104,7 +104,7 @@ Public Class Tisk
         End Try
         Assert.Equal(1, strany)
         Dim text = Vytisknuto(od, 1)
-        For Each s In {"Detailní výpis", "15.03.2006", "777111222", "222333444", "604999888", "Provolané minuty celkem"}
+        For Each s In {"Detailní výpis", "15.03.2006", "777111222", "222333444", "604999888", "3,50", "0:03:25", "Provolané minuty celkem", "s DPH"}
             Assert.Contains(s, text)
         Next
     End Sub
@@ -143,9 +143,15 @@ Public Class Tisk
                End Sub
     End Function
 
-    ''' <summary>Clicks a link label as the user does.</summary>
+    ''' <summary>Clicks a link label as the user does: with the mouse, amid its caption as drawn.</summary>
     Private Shared Sub Klikni(odkaz As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(odkaz, {New LinkLabelLinkClickedEventArgs(odkaz.Links(0))})
+        If TypeOf odkaz.Parent Is TabPage Then CType(odkaz.Parent.Parent, TabControl).SelectedTab = CType(odkaz.Parent, TabPage)
+        Dim sloupce = Program.Popisek(odkaz, 0)
+        Assert.True(sloupce.Count > 0, odkaz.Name & ": popisek není vidět")
+        Dim bod As New MouseEventArgs(MouseButtons.Left, 1, sloupce(sloupce.Count \ 2), odkaz.Height \ 2, 0)
+        For Each udalost In {"OnMouseDown", "OnMouseUp"}
+            GetType(LinkLabel).GetMethod(udalost, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(odkaz, {bod})
+        Next
     End Sub
 
     Private Shared Function Pole(Of T)(o As Object, nazev As String) As T
@@ -154,6 +160,7 @@ Public Class Tisk
 
     ''' <summary>The pages that a print preview window rendered; closes the window.</summary>
     Private Shared Function StranyNahledu(f As Form) As Integer
+        CType(f, PrintPreviewDialog).PrintPreviewControl.Refresh() ' renders the pages, if not yet
         Dim strany = Pole(Of PreviewPageInfo())(CType(f, PrintPreviewDialog).PrintPreviewControl, "page_infos")
         f.Close()
         Return strany.Count(Function(s) s.Image IsNot Nothing)
