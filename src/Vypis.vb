@@ -23,6 +23,7 @@ Public Class Vypis
     Private Sub mnKonecP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnKonecP.Click
         ' Ends the whole program, while Konec výpisu closes only this form.
         Application.Exit()
+        End ' Mono's Application.Exit ends only this window's modal loop, not the main window's
     End Sub
 
     Private Sub mnKonecV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnKonecV.Click

@@ -49,8 +49,8 @@ Public Class Start
 End Class
 
 ''' <summary>
-''' Job 24: "Konec progarmu" and the main window's close box save the settings and end the
-''' process. The program runs in a process of its own, on a new install beside this run's: the
+''' Job 24: "Konec progarmu", the main window's close box and the statement window's "Konec
+''' programu" end the process; the first two save the settings. The program runs in a process of its own, on a new install beside this run's: the
 ''' runner started there with a step of Podproces, which passes only if the process ends first.
 ''' </summary>
 Public Class Konec
@@ -68,7 +68,8 @@ Public Class Konec
         Assert.Equal("1|" & Date.Today.ToString("yyyy-MM-dd"), Dotaz(instalace & "/StartTD.mdb", "SELECT PocetSpusteni || '|' || substr(DatumSpusteni, 1, 10) FROM TabStart1"))
         Assert.Equal("Poplatek za zkoušku", Dotaz(instalace & "/NZaklad.mdb", "SELECT nNazevPoplatky1 FROM TUlozeni4"))
         Podproces(instalace, "ZavreniOkna")
-        Assert.Equal("2", Dotaz(instalace & "/StartTD.mdb", "SELECT PocetSpusteni FROM TabStart1"))
+        Podproces(instalace, "KonecZVypisu")
+        Assert.Equal("3", Dotaz(instalace & "/StartTD.mdb", "SELECT PocetSpusteni FROM TabStart1"))
     End Sub
 
     Private Shared Sub Podproces(instalace As String, krok As String)
@@ -116,6 +117,17 @@ Public Class Podproces
                    End Sub)
         Assert.Equal({"5", "Poplatek za zkoušku"}, {Obdobi, NazevPoplatky1})
         Program.Na(Sub() frmHlavni.Close())
+        Thread.Sleep(30000)
+        Throw New TimeoutException("Program neskončil")
+    End Sub
+
+    ''' <summary>"Konec programu" of the statement window, over the main window.</summary>
+    <Fact>
+    Public Sub KonecZVypisu()
+        Program.Spust(False)
+        Dim cesta = Path.Combine(Program.Slozka, "konec-karneval.txt")
+        File.WriteAllText(cesta, "15.03.2006 10:15:00 1 777111222 0:03:25 3.50 Místní volání" & vbCrLf)
+        Program.Na(Sub() frmHlavni.mnNactiKarneval.PerformClick(), Program.Soubor(cesta), Sub(f) frmVypis.mnKonecP.PerformClick())
         Thread.Sleep(30000)
         Throw New TimeoutException("Program neskončil")
     End Sub
