@@ -50,12 +50,13 @@ End Class
 
 ''' <summary>
 ''' Job 24: "Konec progarmu", the main window's close box and the statement window's "Konec
-''' programu" end the process; the first two save the settings. The program runs in a process of its own, on a new install beside this run's: the
-''' runner started there with a step of Podproces, which passes only if the process ends first.
+''' programu" end the process; the first two save the settings. The program runs in a process of
+''' its own, on a new install beside this run's: the runner started there with a step of
+''' Podproces, which passes only if the process ends first.
 ''' </summary>
 Public Class Konec
     <Fact>
-    Public Sub KonecAZavreniOknaUloziNastaveniAUkonciProces()
+    Public Sub KazdyKonecUkonciProcesAKonecIZavreniUloziNastaveni()
         Dim instalace = Path.Combine(Path.GetTempPath(), "telefon-detail-konec")
         If Directory.Exists(instalace) Then Directory.Delete(instalace, True)
         For Each podslozka In {"", "Images", "Ikon", "data"}
