@@ -61,7 +61,7 @@ Public Class Konec
         If Directory.Exists(instalace) Then Directory.Delete(instalace, True)
         For Each podslozka In {"", "Images", "Ikon", "data"}
             Directory.CreateDirectory(Path.Combine(instalace, podslozka))
-            For Each puvodni In Directory.GetFiles(Path.Combine(Program.Slozka, podslozka)).Where(Function(s) Not s.EndsWith(".mdb"))
+            For Each puvodni In Directory.GetFiles(Path.Combine(Program.Slozka, podslozka)).Where(Function(s) Not s.EndsWith(".mdb") AndAlso Not s.EndsWith(".old"))
                 File.Copy(puvodni, Path.Combine(instalace, podslozka, Path.GetFileName(puvodni)))
             Next
         Next
@@ -103,9 +103,7 @@ Public Class Podproces
     Public Sub KonecProgramu()
         Program.Spust()
         Program.Na(Sub() NazevPoplatky1 = "Poplatek za zkoušku")
-        Program.Na(Sub() frmHlavni.KonecP.PerformClick())
-        Thread.Sleep(30000)
-        Throw New TimeoutException("Program neskončil")
+        Ukonci(Sub() frmHlavni.KonecP.PerformClick())
     End Sub
 
     ''' <summary>The next start: the splash shows the first start, the settings are read back; then the close box.</summary>
@@ -117,9 +115,7 @@ Public Class Podproces
                        Assert.Equal({"1", CStr(Date.Today)}, {uvod.lblPocetSpusteni.Text, uvod.lblDatum.Text})
                    End Sub)
         Assert.Equal({"5", "Poplatek za zkoušku"}, {Obdobi, NazevPoplatky1})
-        Program.Na(Sub() frmHlavni.Close())
-        Thread.Sleep(30000)
-        Throw New TimeoutException("Program neskončil")
+        Ukonci(Sub() frmHlavni.Close())
     End Sub
 
     ''' <summary>"Konec programu" of the statement window, over the main window.</summary>
@@ -128,7 +124,12 @@ Public Class Podproces
         Program.Spust(False)
         Dim cesta = Path.Combine(Program.Slozka, "konec-karneval.txt")
         File.WriteAllText(cesta, "15.03.2006 10:15:00 1 777111222 0:03:25 3.50 Místní volání" & vbCrLf)
-        Program.Na(Sub() frmHlavni.mnNactiKarneval.PerformClick(), Program.Soubor(cesta), Sub(f) frmVypis.mnKonecP.PerformClick())
+        Ukonci(Sub() frmHlavni.mnNactiKarneval.PerformClick(), Program.Soubor(cesta), Sub(f) frmVypis.mnKonecP.PerformClick())
+    End Sub
+
+    ''' <summary>Runs a user's exit as Program.Na does; the program must end the process within 30 seconds.</summary>
+    Private Shared Sub Ukonci(akce As Action, ParamArray kroky As Action(Of Form)())
+        Program.Na(akce, kroky)
         Thread.Sleep(30000)
         Throw New TimeoutException("Program neskončil")
     End Sub
