@@ -521,12 +521,16 @@ Partial Public Class [Global]
                         NazevInfolimit = "Infolimit"
                         CenaInfolimit = Radek("CenaInfolimit").ToString
                         PopisInfolimit = Radek("PopisInfolimit").ToString
+                        CisloInfolimit = 1
                     Else
                         MsgBox("K tomuto tarifu nelze službu ""Infolimit"" zřizovat", MsgBoxStyle.Information, "Upozornění")
+                        NazevInfolimit = "Služba neaktivní"
+                        CenaInfolimit = 0
+                        PopisInfolimit = "Služba není aktivovaná"
+                        CisloInfolimit = 0
                     End If
                 End If
             Next
-            CisloInfolimit = 1
         Else
             MsgBox("K digitální lince nelze službu ""Infolimit"" zřizovat", MsgBoxStyle.Information, "Upozornění")
             NazevInfolimit = "Služba neaktivní"
@@ -567,12 +571,16 @@ Partial Public Class [Global]
                         NazevSmerovani = "Pevné směrovaní"
                         CenaSmerovani = Radek("CenaSmerovani").ToString
                         PopisSmerovani = Radek("PopisSmerovani").ToString
+                        CisloSmerovani = 1
                     Else
                         MsgBox("K tomuto tarifu nelze službu ""Pevné směrování"" zřizovat", MsgBoxStyle.Information, "Upozornění")
+                        NazevSmerovani = "Služba neaktivní"
+                        CenaSmerovani = 0
+                        PopisSmerovani = "Služba není aktivovaná"
+                        CisloSmerovani = 0
                     End If
                 End If
             Next
-            CisloSmerovani = 1
         Else
             MsgBox("K digitální lince nelze službu ""Pevné směrování"" zřizovat", MsgBoxStyle.Information, "Upozornění")
             NazevSmerovani = "Služba neaktivní"
