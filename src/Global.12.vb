@@ -156,7 +156,7 @@ Partial Public Class [Global]
             End If
 
             For Each Radek In DsGlobal1.Tables("Tmemobox").Rows
-                If lblNazevM.Text = Radek("Nazev").ToString Then
+                If NazevMemobox = Radek("Nazev").ToString Then
                     NazevMemobox = Radek("Nazev").ToString
                     CenaMemobox = CSng(Radek("Poplatek").ToString)
                     PopisMemobox = Radek("Popis").ToString
@@ -221,9 +221,8 @@ Partial Public Class [Global]
         ' A slot counts as free only while its label reads "(None)". The btSmaz buttons reset it
         ' to that text. Slots fill in the order 1 to 4.
         If lblPoplatek1.Text = "(None)" Then
-            ' The name is stored before the amount is parsed. If parsing fails, the label is not
+            ' The name is stored after the amount is parsed. If parsing fails, the label is not
             ' rewritten, so the slot still shows as free.
-            NazevPoplatky1 = txtNazevP.Text
             Try
                 ' The parse follows the current culture. Non-numeric text throws and is caught
                 ' below.
@@ -235,13 +234,13 @@ Partial Public Class [Global]
                 txtPoplatek.Text = 0
                 Exit Sub
             End Try
+            NazevPoplatky1 = txtNazevP.Text
             txtPoplatek.Text = 0
             txtNazevP.Text = ""
             ZapisLabely()
             Exit Sub
         End If
         If lblPoplatek2.Text = "(None)" Then
-            NazevPoplatky2 = txtNazevP.Text
             Try
                 CenaPoplatky2 = CType(txtPoplatek.Text, Single)
             Catch
@@ -249,13 +248,13 @@ Partial Public Class [Global]
                 txtPoplatek.Text = 0
                 Exit Sub
             End Try
+            NazevPoplatky2 = txtNazevP.Text
             txtPoplatek.Text = 0
             txtNazevP.Text = ""
             ZapisLabely()
             Exit Sub
         End If
         If lblPoplatek3.Text = "(None)" Then
-            NazevPoplatky3 = txtNazevP.Text
             Try
                 CenaPoplatky3 = CType(txtPoplatek.Text, Single)
             Catch
@@ -263,6 +262,7 @@ Partial Public Class [Global]
                 txtPoplatek.Text = 0
                 Exit Sub
             End Try
+            NazevPoplatky3 = txtNazevP.Text
             txtPoplatek.Text = 0
             txtNazevP.Text = ""
             ZapisLabely()
@@ -270,7 +270,6 @@ Partial Public Class [Global]
         End If
 
         If lblPoplatek4.Text = "(None)" Then
-            NazevPoplatky4 = txtNazevP.Text
             Try
                 CenaPoplatky4 = CType(txtPoplatek.Text, Single)
             Catch
@@ -278,6 +277,7 @@ Partial Public Class [Global]
                 txtPoplatek.Text = 0
                 Exit Sub
             End Try
+            NazevPoplatky4 = txtNazevP.Text
             txtPoplatek.Text = 0
             txtNazevP.Text = ""
             ZapisLabely()
