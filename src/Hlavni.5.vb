@@ -93,7 +93,9 @@ Partial Public Class Hlavni
       frmOstatni.Label1.Visible = True
       frmOstatni.btVynuluj.Visible = True
       frmOstatni.Label3.Visible = False
+      frmOstatni.StartPosition = FormStartPosition.CenterParent
       frmGlobal.ShowDialog()
+      frmGlobal.StartPosition = FormStartPosition.CenterParent
     Else
       ' Sets the same state that the first-run branch restores after its dialog closes, so later
       ' openings look the same either way.
