@@ -368,7 +368,11 @@ Partial Public Class Hlavni
                 End If
                 FileCopy(UrcCestuCelaNZaklad, ZalCestuCelaNZaklad)
                 FileCopy(UrcCestuCelaStartTD, ZalCestuCelaStartTD)
-                FileCopy(UrcCestuCelaTeltabNewOld, ZalCestuCelaTeltabNewOld)
+                If File.Exists(UrcCestuCelaTeltabNewOld) Then
+                    FileCopy(UrcCestuCelaTeltabNewOld, ZalCestuCelaTeltabNewOld)
+                ElseIf File.Exists(ZalCestuCelaTeltabNewOld) Then
+                    File.Delete(ZalCestuCelaTeltabNewOld)
+                End If
                 FileCopy(UrcCestuCelaTeltabNew, ZalCestuCelaTeltabNew)
                 FileCopy(UrcCestuCelaDatum, ZalCestuCelaDatum)
                 MsgBox("Záloha dat byla úspěšně provedena", _
@@ -428,9 +432,10 @@ Partial Public Class Hlavni
         UrcCestuStartTD = InstalAdr & "\StartTD.mdb"
         UrcCestuTeltabNewOld = InstalAdr & "\TelTabNew.old"
         UrcCestujTeltabNew = InstalAdr & "\TelTabNew.mdb"
-        ' All four data files and zalInfo.ztb must be present before anything is overwritten.
+        ' The data files and zalInfo.ztb must be present before anything is overwritten;
+        ' zalTelTabNewOld.ztb exists only when an import had been done before the backup.
         If File.Exists(ZalCestuNZaklad) And File.Exists(ZalCestuStartTD) And _
-            File.Exists(ZalCestuTeltabNewOld) And File.Exists(ZalCestuTeltabNew) And _
+            File.Exists(ZalCestuTeltabNew) And _
             File.Exists(InfoSoubor) Then
 
             Try
@@ -462,7 +467,7 @@ Partial Public Class Hlavni
                         ' checks above.
                         FileCopy(ZalCestuNZaklad, UrcCestuNZaklad)
                         FileCopy(ZalCestuStartTD, UrcCestuStartTD)
-                        FileCopy(ZalCestuTeltabNewOld, UrcCestuTeltabNewOld)
+                        If File.Exists(ZalCestuTeltabNewOld) Then FileCopy(ZalCestuTeltabNewOld, UrcCestuTeltabNewOld)
                         FileCopy(ZalCestuTeltabNew, UrcCestujTeltabNew)
                         MsgBox("Obnova dat byla úspěšně provedena", _
                                MsgBoxStyle.OkOnly, "Obnova dat")

@@ -11,9 +11,8 @@
 ' - OleDbConnection: "Data Source=X.mdb" in a Jet connection string names the file X.mdb,
 '   relative to the current folder as with Jet (the program ChDir's to the install folder
 '   first). The file is an SQLite database; when it is missing (or empty) and X.sql lies beside
-'   it, X.mdb is first created by running X.sql (TelTabNew.mdb with TelTabNew.old, the install's
-'   contacts before an import). A real Jet (Access) file is refused with a clear message. All
-'   other connection string keys are ignored.
+'   it, X.mdb is first created by running X.sql. A real Jet (Access) file is refused with a clear
+'   message. All other connection string keys are ignored.
 ' - OleDbCommand: the designer SQL runs as it is. Its positional "?" parameters are bound in
 '   order (SQLite reads "?" the same way); square-bracket names and Czech column names need no
 '   change in SQLite.
@@ -1170,10 +1169,6 @@ Namespace Global.System.Data.OleDb
                     Dim script As String = ScriptFor(path)
                     If script IsNot Nothing Then
                         CreateFromScript(script, path)
-                        ' A new install's TelTabNew.old (the contacts as before a version-10 import,
-                        ' which the backup copies) is the same empty database.
-                        Dim old As String = IO.Path.ChangeExtension(path, ".old")
-                        If IO.Path.GetFileName(path) = "TelTabNew.mdb" AndAlso Not File.Exists(old) Then CreateFromScript(script, old)
                         Return
                     End If
                     If Not info.Exists Then

@@ -61,9 +61,10 @@ Public Class PraceSDaty
     End Sub
 
     ''' <summary>
-    ''' On a new install's files the backup writes all five, "Přidat nový záznam" after the folder
-    ''' picker saves at once, and the restore brings back the days and a card deleted since; a card
-    ''' added after the restore (the database numbers it anew) can be edited and deleted.
+    ''' On a new install's files (no TelTabNew.old before an import) the backup writes the other
+    ''' four, "Přidat nový záznam" after the folder picker saves at once, and the restore brings
+    ''' back the days and a card deleted since; a card added after the restore (the database
+    ''' numbers it anew) can be edited and deleted.
     ''' </summary>
     <Fact>
     Public Sub NovaInstalaceSeZalohujeAObnovaVratiPozdejsiZmenu()
@@ -72,7 +73,7 @@ Public Class PraceSDaty
         Dim dny = Obdobi
         Program.Na(Sub() frmHlavni.mnZaloha.PerformClick(), Vyber(cil))
         Dim zaloha = cil & "/Zaloha Telefon Detail"
-        Assert.Equal({"zalInfo.ztb", "zalNZaklad.ztb", "zalStartTD.ztb", "zalTelTabNew.ztb", "zalTelTabNewOld.ztb"},
+        Assert.Equal({"zalInfo.ztb", "zalNZaklad.ztb", "zalStartTD.ztb", "zalTelTabNew.ztb"},
                      Directory.GetFiles(zaloha).Select(Function(s) Path.GetFileName(s)).OrderBy(Function(s) s, StringComparer.Ordinal))
         Program.Na(Sub() frmHlavni.mnPridej.PerformClick(), Karty.Karta("Firma Po záloze s.r.o.", "920000002", ""))
         Assert.NotNull(Karty.Ulozena("Firma Po záloze s.r.o."))
