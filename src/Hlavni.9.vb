@@ -251,11 +251,10 @@ Partial Public Class Hlavni
         ' This is also true when the table has no rows, because neither loop then runs.
         If Duplicity = "" Then
             Duplicity = "Žádná duplicitní čísla nenalezena"
+        Else
+            ' The header is prepended only when at least one duplicate was found.
+            Duplicity = "Byla nalezena tato duplicitní telefonní čísla: " & vbCrLf & " - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - " & vbCrLf & Duplicity
         End If
-
-        ' The header is prepended in both cases, including when Duplicity holds the no-duplicates
-        ' message.
-        Duplicity = "Byla nalezena tato duplicitní telefonní čísla: " & vbCrLf & " - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - " & vbCrLf & Duplicity
 
         lblPrace.Visible = False
         ' The text box and close button are hidden until a scan completes and are hidden again by
