@@ -299,14 +299,14 @@ Module Module1
         Dim DelkaGT150, PPRadky As Int32
         Dim PPSlova As Int16
 
-        Dim KonecText, KonecRadku As Int16
+        Dim KonecText, KonecRadku As Int32
 
         PPSlova = 0
 
 
         ' Every comma and CR ends a field, so PPSlova is the field count and bounds PoleSlov and
-        ' all per-group arrays. KonecText and PPSlova are Int16, so a text longer than 32,767
-        ' characters, or one with that many separators, throws OverflowException.
+        ' all per-group arrays. PPSlova is Int16, so a text with more than 32,767 separators
+        ' throws OverflowException.
         KonecText = frmHlavni.txtCelyText.Text.Length
         For N = 0 To KonecText - 1
             K = frmHlavni.txtCelyText.Text.Substring(N, 1)
@@ -444,11 +444,14 @@ Module Module1
         ' call on 03.04.2010 give month 3.
         If Obdobi <= P2 Then
             ObdobiMesic = q
+        ElseIf q = 1 Then
+            ObdobiMesic = 12
+            L12 = CStr(CInt(L12) - 1)
         Else
             ObdobiMesic = q - 1
         End If
-        ' ObdobiMesic is 0 when the first call falls in January before the start day. No name
-        ' matches then, and MesicTisk keeps its earlier value.
+        ' When the first call falls in January before the start day, the period begins in
+        ' December of the previous year.
         If ObdobiMesic = 1 Then
             MesicTisk = "leden"
         End If
@@ -494,20 +497,22 @@ Module Module1
         Od3 = ObdobiMesic
         Rok = L12
 
-        ' The period ends the day before the start day, one month later, and start day 1 maps to a
-        ' fixed end day of 30. For example, a start of 15.3.2010 gives "15.3.2010 až 14.4.2010",
-        ' and a December start moves the end into the next year.
+        ' The period ends the day before the start day, one month later, and start day 1 ends on
+        ' the last day of the same month. For example, a start of 15.3.2010 gives "15.3.2010 až
+        ' 14.4.2010", and a December start moves the end into the next year.
         If Od = 1 Then
-            Do1 = 30
+            Do1 = Date.DaysInMonth(Rok, Od3)
         Else
             Do1 = Od - 1
         End If
-        If Od3 = 12 Then
+        If Od = 1 Then
+            Do3 = Od3
+        ElseIf Od3 = 12 Then
             Do3 = 1
         Else
             Do3 = Od3 + 1
         End If
-        If Od3 = 12 Then
+        If Od3 = 12 And Od <> 1 Then
             RokDo = Rok + 1
         Else
             RokDo = Rok
@@ -561,7 +566,7 @@ Module Module1
         Dim DelkaGT150, PPRadky As Int32
         Dim PPSlova As Int16
 
-        Dim KonecText, KonecRadku As Int16
+        Dim KonecText, KonecRadku As Int32
 
         PPSlova = 0
 
@@ -694,6 +699,9 @@ Module Module1
 
         If Obdobi <= P2 Then
             ObdobiMesic = q
+        ElseIf q = 1 Then
+            ObdobiMesic = 12
+            L12 = CStr(CInt(L12) - 1)
         Else
             ObdobiMesic = q - 1
         End If
@@ -743,16 +751,18 @@ Module Module1
         Rok = L12
 
         If Od = 1 Then
-            Do1 = 30
+            Do1 = Date.DaysInMonth(Rok, Od3)
         Else
             Do1 = Od - 1
         End If
-        If Od3 = 12 Then
+        If Od = 1 Then
+            Do3 = Od3
+        ElseIf Od3 = 12 Then
             Do3 = 1
         Else
             Do3 = Od3 + 1
         End If
-        If Od3 = 12 Then
+        If Od3 = 12 And Od <> 1 Then
             RokDo = Rok + 1
         Else
             RokDo = Rok
@@ -800,7 +810,7 @@ Module Module1
         Dim DelkaGT150, PPRadky As Int32
         Dim PPSlova As Int16
 
-        Dim KonecText, KonecRadku As Int16
+        Dim KonecText, KonecRadku As Int32
 
         PPSlova = 0
 
@@ -872,7 +882,7 @@ Module Module1
             'Ošetření proti prázdné položce bez telefonního čísla
 
             If PoleSlov(G1 + 6 + N) = "" Then
-                PoleSlov(G1 + 6 + N) = Format(PoleSlov(G1 + 5 + N), "0,00")
+                PoleSlov(G1 + 6 + N) = Format(PoleSlov(G1 + 6 + N), "0,00")
             End If
             If PoleSlov(G1 + 3 + N) = "" Then
                 PoleSlov(G1 + 3 + N) = "Nerozh."
@@ -924,6 +934,9 @@ Module Module1
 
         If Obdobi <= P2 Then
             ObdobiMesic = q
+        ElseIf q = 1 Then
+            ObdobiMesic = 12
+            L12 = CStr(CInt(L12) - 1)
         Else
             ObdobiMesic = q - 1
         End If
@@ -973,24 +986,26 @@ Module Module1
         Rok = L12
 
         If Od = 1 Then
-            Do1 = 30
+            Do1 = Date.DaysInMonth(Rok, Od3)
         Else
             Do1 = Od - 1
         End If
-        If Od3 = 12 Then
+        If Od = 1 Then
+            Do3 = Od3
+        ElseIf Od3 = 12 Then
             Do3 = 1
         Else
             Do3 = Od3 + 1
         End If
-        If Od3 = 12 Then
+        If Od3 = 12 And Od <> 1 Then
             RokDo = Rok + 1
         Else
             RokDo = Rok
         End If
 
-        ' The ".0" restores the leading zero that is lost when a two-digit year such as "09" is
-        ' converted to Int32, giving "…09".
-        ObdobiTisk = Od & "." & Od3 & ".0" & Rok & " až " & Do1 & "." & Do3 & ".0" & RokDo
+        ' The "00" format restores the leading zero that is lost when a two-digit year such as
+        ' "09" is converted to Int32, giving "…09".
+        ObdobiTisk = Od & "." & Od3 & "." & Format(Rok, "00") & " až " & Do1 & "." & Do3 & "." & Format(RokDo, "00")
         frmVypis.lblUcto.Text = ObdobiTisk
 
         Rozuctuj2()
@@ -1036,7 +1051,7 @@ Module Module1
         Dim J, C As String
         Dim R As Int32
         R = 0
-        Dim KonecText As Int16
+        Dim KonecText As Int32
         PPSlova = 0
 
         KonecText = frmHlavni.txtCelyText.Text.Length
@@ -1226,10 +1241,10 @@ Module Module1
                         trojcislo3 = "00"
                         trojcislo2 = trojcislo2 + 1
                     End If
-                    ' The rebuilt "h:m:s" text is converted back to Date on assignment. Only the
-                    ' duration changes; the price summed above is taken from the statement as it
-                    ' stands.
-                    Delka2 = trojcislo & ":" & trojcislo2 & ":" & trojcislo3
+                    ' The duration is rebuilt from its parts, so minute 60 carries into the hour.
+                    ' Only the duration changes; the price summed above is taken from the
+                    ' statement as it stands.
+                    Delka2 = Date.MinValue.AddHours(trojcislo).AddMinutes(trojcislo2).AddSeconds(trojcislo3)
                 End If
             Else
                 DatumVypsat = "Pevná linka"
@@ -1242,7 +1257,7 @@ Module Module1
                         trojcislo3 = "00"
                         trojcislo2 = trojcislo2 + 1
                     End If
-                    Delka2 = trojcislo & ":" & trojcislo2 & ":" & trojcislo3
+                    Delka2 = Date.MinValue.AddHours(trojcislo).AddMinutes(trojcislo2).AddSeconds(trojcislo3)
                 End If
             End If
 
@@ -1287,6 +1302,9 @@ Module Module1
         ' record.
         If ObdobiK <= P2 Then
             ObdobiMesic = q
+        ElseIf q = 1 Then
+            ObdobiMesic = 12
+            L12 = CStr(CInt(L12) - 1)
         Else
             ObdobiMesic = q - 1
         End If
@@ -1336,16 +1354,18 @@ Module Module1
         Rok = L12
 
         If Od = 1 Then
-            Do1 = 30
+            Do1 = Date.DaysInMonth(Rok, Od3)
         Else
             Do1 = Od - 1
         End If
-        If Od3 = 12 Then
+        If Od = 1 Then
+            Do3 = Od3
+        ElseIf Od3 = 12 Then
             Do3 = 1
         Else
             Do3 = Od3 + 1
         End If
-        If Od3 = 12 Then
+        If Od3 = 12 And Od <> 1 Then
             RokDo = Rok + 1
         Else
             RokDo = Rok
@@ -1400,7 +1420,7 @@ Module Module1
         Dim C As String
         Dim R As Int32
         R = 0
-        Dim KonecText As Int16
+        Dim KonecText As Int32
         Dim NS, BS As Boolean
         PPSlova = 0
 
@@ -1548,7 +1568,7 @@ Module Module1
                         trojcislo3 = "00"
                         trojcislo2 = trojcislo2 + 1
                     End If
-                    Delka2 = trojcislo & ":" & trojcislo2 & ":" & trojcislo3
+                    Delka2 = Date.MinValue.AddHours(trojcislo).AddMinutes(trojcislo2).AddSeconds(trojcislo3)
                 End If
             Else
                 DatumVypsat = "Pevná linka"
@@ -1559,7 +1579,7 @@ Module Module1
                         trojcislo3 = "00"
                         trojcislo2 = trojcislo2 + 1
                     End If
-                    Delka2 = trojcislo & ":" & trojcislo2 & ":" & trojcislo3
+                    Delka2 = Date.MinValue.AddHours(trojcislo).AddMinutes(trojcislo2).AddSeconds(trojcislo3)
                 End If
             End If
 
@@ -1598,6 +1618,9 @@ Module Module1
 
         If ObdobiK <= P2 Then
             ObdobiMesic = q
+        ElseIf q = 1 Then
+            ObdobiMesic = 12
+            L12 = CStr(CInt(L12) - 1)
         Else
             ObdobiMesic = q - 1
         End If
@@ -1647,16 +1670,18 @@ Module Module1
         Rok = L12
 
         If Od = 1 Then
-            Do1 = 30
+            Do1 = Date.DaysInMonth(Rok, Od3)
         Else
             Do1 = Od - 1
         End If
-        If Od3 = 12 Then
+        If Od = 1 Then
+            Do3 = Od3
+        ElseIf Od3 = 12 Then
             Do3 = 1
         Else
             Do3 = Od3 + 1
         End If
-        If Od3 = 12 Then
+        If Od3 = 12 And Od <> 1 Then
             RokDo = Rok + 1
         Else
             RokDo = Rok
@@ -1712,7 +1737,7 @@ Module Module1
         Dim C As String
         Dim R As Int32
         R = 0
-        Dim KonecText As Int16
+        Dim KonecText As Int32
         Dim NS, BS As Boolean
         PPSlova = 0
 
@@ -1775,10 +1800,9 @@ Module Module1
                         O = O - 1
                     ElseIf O = 1 Then
                         ' Keeps the last nine characters, so "00123456789" becomes "123456789". A
-                        ' number shorter than nine characters makes Remove throw
-                        ' ArgumentOutOfRangeException.
+                        ' number shorter than nine characters is kept whole.
                         XX = JJ8.Length
-                        xxxx2 = JJ8.Remove(0, XX - 9)
+                        xxxx2 = JJ8.Remove(0, Math.Max(XX - 9, 0))
                         PoleCislo(V1) = xxxx2
                     End If
                     If O = 2 Then
@@ -1851,7 +1875,7 @@ Module Module1
                         trojcislo3 = "00"
                         trojcislo2 = trojcislo2 + 1
                     End If
-                    Delka2 = trojcislo & ":" & trojcislo2 & ":" & trojcislo3
+                    Delka2 = Date.MinValue.AddHours(trojcislo).AddMinutes(trojcislo2).AddSeconds(trojcislo3)
                 End If
             Else
                 DatumVypsat = "Pevná linka"
@@ -1862,7 +1886,7 @@ Module Module1
                         trojcislo3 = "00"
                         trojcislo2 = trojcislo2 + 1
                     End If
-                    Delka2 = trojcislo & ":" & trojcislo2 & ":" & trojcislo3
+                    Delka2 = Date.MinValue.AddHours(trojcislo).AddMinutes(trojcislo2).AddSeconds(trojcislo3)
                 End If
             End If
 
@@ -1898,6 +1922,9 @@ Module Module1
 
         If ObdobiK <= P2 Then
             ObdobiMesic = q
+        ElseIf q = 1 Then
+            ObdobiMesic = 12
+            L12 = CStr(CInt(L12) - 1)
         Else
             ObdobiMesic = q - 1
         End If
@@ -1947,16 +1974,18 @@ Module Module1
         Rok = L12
 
         If Od = 1 Then
-            Do1 = 30
+            Do1 = Date.DaysInMonth(Rok, Od3)
         Else
             Do1 = Od - 1
         End If
-        If Od3 = 12 Then
+        If Od = 1 Then
+            Do3 = Od3
+        ElseIf Od3 = 12 Then
             Do3 = 1
         Else
             Do3 = Od3 + 1
         End If
-        If Od3 = 12 Then
+        If Od3 = 12 And Od <> 1 Then
             RokDo = Rok + 1
         Else
             RokDo = Rok

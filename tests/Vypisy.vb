@@ -113,20 +113,44 @@ Public Class Vypisy
                      }.Concat(Rozuctovano("2006")), Nacti(frmHlavni.mnNactiKVS, "do2005.csv", Do2005))
     End Sub
 
+    ''' <summary>A statement of 400 calls, over 32,767 characters, loads whole.</summary>
+    <Fact>
+    Public Sub DlouhyVypisSeNacteCely()
+        Dim v = Nacti(frmHlavni.mnNactiKVS, "dlouhy.csv", Do2005.Take(1).Concat(Enumerable.Repeat(Do2005(1), 400)).ToArray())
+        Assert.Equal("15.03.2006|10:15:00|" & Alfa & "|0:03:25|Mobilní síť|3|2,50|0:03:20", v(399))
+        Assert.StartsWith("1000,00 Kč|", v(400))
+    End Sub
+
+    Private Shared ReadOnly Od2005 As String() = {
+        "Ucet,Linka,Sluzba,Druh,Smer,Datum,Cas,Volane,Zeme,Uctovano,Provoz,Jednotky,Zaklad,Cena,Tarif,Skutecne",
+        "1,2,Hlas,Mobilní,CZ,15.03.06,10:15:00," & Alfa & ",CZ,0:03:25,Mobilní síť,3,2.50,2.50,Den,0:03:20",
+        "1,2,Hlas,Místní,CZ,15.03.06,10:20:00," & Beta & ",CZ,0:02:00,Místní,1,1.20,1.20,Den,0:01:55",
+        "1,2,Hlas,Ostatní,CZ,16.03.06,11:00:00," & Zdarma & ",CZ,0:01:00,Zelená linka,0,0.00,,Den,0:01:00",
+        "1,2,Hlas,Mobilní,CZ,16.03.06,12:00:00," & Cizi & ",CZ,0:00:40,Mobilní síť,1,1.30,1.30,Den,0:00:40"}
+
     <Fact>
     Public Sub KompletniVypisOd2005()
-        Dim v = Nacti(frmHlavni.mnNactiKVN, "od2005.csv", {
-            "Ucet,Linka,Sluzba,Druh,Smer,Datum,Cas,Volane,Zeme,Uctovano,Provoz,Jednotky,Zaklad,Cena,Tarif,Skutecne",
-            "1,2,Hlas,Mobilní,CZ,15.03.06,10:15:00," & Alfa & ",CZ,0:03:25,Mobilní síť,3,2.50,2.50,Den,0:03:20",
-            "1,2,Hlas,Místní,CZ,15.03.06,10:20:00," & Beta & ",CZ,0:02:00,Místní,1,1.20,1.20,Den,0:01:55",
-            "1,2,Hlas,Ostatní,CZ,16.03.06,11:00:00," & Zdarma & ",CZ,0:01:00,Zelená linka,0,0.00,,Den,0:01:00",
-            "1,2,Hlas,Mobilní,CZ,16.03.06,12:00:00," & Cizi & ",CZ,0:00:40,Mobilní síť,1,1.30,1.30,Den,0:00:40"})
+        Dim v = Nacti(frmHlavni.mnNactiKVN, "od2005.csv", Od2005)
         Assert.Equal({"15.03.06|10:15:00|" & Alfa & "|0:03:25|Mobilní síť|3|2,50|0:03:20",
                       "15.03.06|10:20:00|" & Beta & "|0:02:00|Místní|1|1,20|0:01:55",
                       "16.03.06|11:00:00|" & Zdarma & "|0:01:00|Zelená linka|0|0,00|0:01:00",
                       "16.03.06|12:00:00|" & Cizi & "|0:00:40|Mobilní síť|1|1,30|0:00:40",
                       "5,00 Kč|7:05 minut|5.3.06 až 4.4.06|5,50 Kč včetně DPH|None|None|None"
                      }.Concat(Rozuctovano("06")), v)
+    End Sub
+
+    ''' <summary>
+    ''' The billing period: a first call in January before the start day begins it in December of
+    ''' the year before, start day 1 ends it on the month's last day, and a year from 2010 on keeps
+    ''' two digits.
+    ''' </summary>
+    <Theory>
+    <InlineData("5", "03.01.10", "5.12.09 až 4.1.10")>
+    <InlineData("1", "15.02.10", "1.2.10 až 28.2.10")>
+    Public Sub ObdobiVyuctovaniPresRokAOdPrvnihoDne(den As String, datum As String, obdobi As String)
+        Module1.Obdobi = den
+        Dim v = Nacti(frmHlavni.mnNactiKVN, "od2005.csv", Od2005.Select(Function(r) r.Replace("15.03.06", datum).Replace("16.03.06", datum)).ToArray())
+        Assert.Equal(obdobi, v(4).Split("|"c)(2))
     End Sub
 
     <Fact>
@@ -198,6 +222,16 @@ Public Class Vypisy
                       "16.03.2006|12:00:00|" & Cizi & "|0:00:40|Mobilnísíť|Nezobrazeno|1,30|0:01:00",
                       "5,00 Kč / 5,95 Kč s DPH|7:05 minut|7.3.2006 až 6.4.2006|5,50 Kč včetně DPH|100|None|None"
                      }.Concat(Rozuctovano("2006")), v)
+    End Sub
+
+    ''' <summary>A short service number and a call into minute 59 that rounds up to the hour.</summary>
+    <Fact>
+    Public Sub VypisUpcSKratkymCislemAHovoremDoKonceHodiny()
+        Dim v = Nacti(frmHlavni.mnUPCbjdn, "upc3.txt", {
+            "Ostatní 1188 15.03.2006 Informace 10:15:00 0:00:50 9.00",
+            "Místní 00420" & Beta & " 15.03.2006 Místní 10:20:00 0:59:40 30.00"})
+        Assert.Equal({"15.03.2006|10:15:00|1188|0:00:50|Informace|Nezobrazeno|9,00|0:02:00",
+                      "15.03.2006|10:20:00|" & Beta & "|0:59:40|Místní|Nezobrazeno|30,00|1:00:00"}, v.Take(2))
     End Sub
 
     ''' <summary>menu: 0-5, the loaders in the order of the jobs.</summary>
