@@ -13,8 +13,11 @@ Public Class Ostatni
         DaOpravStart.Fill(DsUpravStart1)
         Try
             ' Rows(0) needs at least one row. A non-numeric value, or one outside 1 to 31, throws
-            ' here, and nmUPK then falls back to 1.
+            ' here; a bad T30 makes nmUPK fall back to 1.
             nmUP.Value = CDec(DsUpravStart1.TabStart1.Rows(0).Item("T20").ToString)
+        Catch ex As Exception
+        End Try
+        Try
             nmUPK.Value = CDec(DsUpravStart1.TabStart1.Rows(0).Item("T30").ToString)
         Catch ex As Exception
             nmUPK.Value = 1
@@ -27,6 +30,7 @@ Public Class Ostatni
             DaOpravStart.Update(DsUpravStart1)
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         MsgBox("Počitadlo spuštění programu bylo vynulováno.", , "Vynulování počitadla")
         Me.Close()
@@ -42,6 +46,7 @@ Public Class Ostatni
             DaOpravStart.Update(DsUpravStart1)
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         DsUpravStart1.Clear()
         ' After the reload, Obdobi and ObdobiK hold the stored values, not the spinner values.
