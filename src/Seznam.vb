@@ -169,7 +169,12 @@ Public Class Seznam
             Next
             ' Pushes the pending deletion through the data adapter to the data source. It also
             ' runs when no name matched, in which case there is no change to send.
-            frmHlavni.DATelSeznam.Update(frmHlavni.DsTelSeznam1)
+            Try
+                frmHlavni.DATelSeznam.Update(frmHlavni.DsTelSeznam1)
+            Catch oExU As Exception
+                frmHlavni.DsTelSeznam1.Tables("TelData").RejectChanges()
+                MsgBox(oExU.Message, MsgBoxStyle.Exclamation, "Mazaný záznam")
+            End Try
             Call NactiSeznam()
         Catch oEx As Exception
             MsgBox("Označte záznam pro smazání karty !", MsgBoxStyle.OkOnly, "Neoznačený záznam")
@@ -292,12 +297,14 @@ Public Class Seznam
             ' handler, including any later search modes.
             HledanNazev = InputBox("Zadejte hledaný výraz", HTextNazev)
             If HledanNazev = "" Then Exit Sub
+            Dim NalezenoNazev As Boolean = False
             Dim RadekH As DataRow
             For Each RadekH In frmHlavni.DsTelSeznam1.Tables("TelData").Rows
                 Dim NalezenStr As String = RadekH.Item("Nazev").ToString
                 ' CompareMethod.Text makes the substring test case-insensitive. InStr returns the
                 ' 1-based position or 0, and any nonzero result counts as True.
                 If InStr(1, NalezenStr, HledanNazev, CompareMethod.Text) Then
+                    NalezenoNazev = True
                     'format hrani
                     Dim NalezenyRadek As String
                     Dim NalezenyRadekN As String
@@ -322,15 +329,16 @@ Public Class Seznam
                               MsgBoxStyle.YesNo, "Nalezená karta") = MsgBoxResult.No Then Exit Sub
                 End If
             Next
-            ' Reached only when the user never answered No, including runs where matches were
-            ' found and the user kept going.
-            MsgBox("Bohužel hledaný text nenalezen", MsgBoxStyle.Exclamation, "Politování")
+            ' Reached only when the user never answered No. The message is shown only when no
+            ' match was found.
+            If Not NalezenoNazev Then MsgBox("Bohužel hledaný text nenalezen", MsgBoxStyle.Exclamation, "Politování")
         End If
         If PodleTelefonu = True Then
             Dim HledanTel As String
             Dim HTextNazev As String = "Hledaný text podle telefonního čísla"
             HledanTel = InputBox("Zadejte hledaný výraz", HTextNazev)
             If HledanTel = "" Then Exit Sub
+            Dim NalezenoTel As Boolean = False
             Dim RadekH As DataRow
             For Each RadekH In frmHlavni.DsTelSeznam1.Tables("TelData").Rows
                 ' DataRow column lookup is case-insensitive here, so "telefon1" reads column
@@ -348,21 +356,23 @@ Public Class Seznam
                        Or InStr(1, NalezenStr4, HledanTel, CompareMethod.Text) _
                        Or InStr(1, NalezenStr5, HledanTel, CompareMethod.Text) _
                        Or InStr(1, NalezenStr6, HledanTel, CompareMethod.Text) Then
+                    NalezenoTel = True
                     'format hrani
                     Dim NalezenyRadek As String
                     Dim NalezenyRadekN As String
                     Dim NalezenMajit As String
                     Dim VolenyRadkIndex As Integer
                     For VolenyRadkIndex = 0 To LViewSeznam.Items.Count - 1
-                        ' SubItems(1) is the main-number column. The list row is located by
-                        ' comparing that column with each of the card's six numbers.
+                        ' SubItems(1) is the main-number column. The list row is located by the
+                        ' card name and by comparing that column with each of the card's six numbers.
                         NalezenyRadek = LViewSeznam.Items(VolenyRadkIndex).SubItems.Item(1).Text
-                        If (NalezenyRadek = NalezenStr1) _
+                        If (LViewSeznam.Items(VolenyRadkIndex).Text = RadekH.Item("Nazev").ToString) _
+                            And ((NalezenyRadek = NalezenStr1) _
                             Or (NalezenyRadek = NalezenStr2) _
                             Or (NalezenyRadek = NalezenStr3) _
                             Or (NalezenyRadek = NalezenStr4) _
                             Or (NalezenyRadek = NalezenStr5) _
-                            Or (NalezenyRadek = NalezenStr6) Then
+                            Or (NalezenyRadek = NalezenStr6)) Then
                             LViewSeznam.Select()
                             LViewSeznam.Items(VolenyRadkIndex).Selected = True
                             LViewSeznam.Items(VolenyRadkIndex).Focused = True
@@ -383,13 +393,14 @@ Public Class Seznam
                               MsgBoxStyle.YesNo, "Nalezená karta") = MsgBoxResult.No Then Exit Sub
                 End If
             Next
-            MsgBox("Bohužel hledaný text nenalezen", MsgBoxStyle.Exclamation, "Politování")
+            If Not NalezenoTel Then MsgBox("Bohužel hledaný text nenalezen", MsgBoxStyle.Exclamation, "Politování")
         End If
         If PodleUlice = True Then
             Dim HledanUlice As String
             Dim HTextNazev As String = "Hledaný text podle ulice"
             HledanUlice = InputBox("Zadejte hledaný výraz", HTextNazev)
             If HledanUlice = "" Then Exit Sub
+            Dim NalezenoUlice As Boolean = False
             Dim RadekH As DataRow
             For Each RadekH In frmHlavni.DsTelSeznam1.Tables("TelData").Rows
                 Dim NalezenUlice As String = RadekH.Item("Adresa").ToString
@@ -397,6 +408,7 @@ Public Class Seznam
                 ' Matches on the Adresa (street) column. The list row is then located by card
                 ' name, as in the name search.
                 If InStr(1, NalezenUlice, HledanUlice, CompareMethod.Text) Then
+                    NalezenoUlice = True
                     'format hrani
                     Dim NalezenyRadek As String
                     Dim NalezenyRadekN As String
@@ -423,19 +435,21 @@ Public Class Seznam
                               MsgBoxStyle.YesNo, "Nalezená karta") = MsgBoxResult.No Then Exit Sub
                 End If
             Next
-            MsgBox("Bohužel text nenalezen", MsgBoxStyle.Exclamation, "Politování")
+            If Not NalezenoUlice Then MsgBox("Bohužel text nenalezen", MsgBoxStyle.Exclamation, "Politování")
         End If
         If PodleMesta = True Then
             Dim HledanMesto As String
             Dim HTextNazev As String = "Hledaný text podle města"
             HledanMesto = InputBox("Zadejte hledaný výraz", HTextNazev)
             If HledanMesto = "" Then Exit Sub
+            Dim NalezenoMesto As Boolean = False
             Dim RadekH As DataRow
             For Each RadekH In frmHlavni.DsTelSeznam1.Tables("TelData").Rows
                 Dim NalezenMesto As String = RadekH.Item("Mesto").ToString
                 Dim NalezenNazev As String = RadekH.Item("Nazev").ToString
                 ' Same flow as the street search, applied to the Mesto column.
                 If InStr(1, NalezenMesto, HledanMesto, CompareMethod.Text) Then
+                    NalezenoMesto = True
                     'format hrani
                     Dim NalezenyRadek As String
                     Dim NalezenyRadekN As String
@@ -462,19 +476,21 @@ Public Class Seznam
                               MsgBoxStyle.YesNo, "Nalezená karta") = MsgBoxResult.No Then Exit Sub
                 End If
             Next
-            MsgBox("Bohužel text nenalezen", MsgBoxStyle.Exclamation, "Politování")
+            If Not NalezenoMesto Then MsgBox("Bohužel text nenalezen", MsgBoxStyle.Exclamation, "Politování")
         End If
         If PodleIC = True Then
             Dim HledanIC As String
             Dim HTextNazev As String = "Hledaný text podle IČO"
             HledanIC = InputBox("Zadejte hledaný výraz", HTextNazev)
             If HledanIC = "" Then Exit Sub
+            Dim NalezenoIC As Boolean = False
             Dim RadekH As DataRow
             For Each RadekH In frmHlavni.DsTelSeznam1.Tables("TelData").Rows
                 Dim NalezenIC As String = RadekH.Item("ICO").ToString
                 Dim NalezenNazev As String = RadekH.Item("Nazev").ToString
                 ' Same flow as the street search, applied to the ICO column.
                 If InStr(1, NalezenIC, HledanIC, CompareMethod.Text) Then
+                    NalezenoIC = True
                     'format hrani
                     Dim NalezenyRadek As String
                     Dim NalezenyRadekN As String
@@ -501,19 +517,21 @@ Public Class Seznam
                               MsgBoxStyle.YesNo, "Nalezená karta") = MsgBoxResult.No Then Exit Sub
                 End If
             Next
-            MsgBox("Bohužel text nenalezen", MsgBoxStyle.Exclamation, "Politování")
+            If Not NalezenoIC Then MsgBox("Bohužel text nenalezen", MsgBoxStyle.Exclamation, "Politování")
         End If
         If PodleDIC = True Then
             Dim HledanDIC As String
             Dim HTextNazev As String = "Hledaný text podle DIČ"
             HledanDIC = InputBox("Zadejte hledaný výraz", HTextNazev)
             If HledanDIC = "" Then Exit Sub
+            Dim NalezenoDIC As Boolean = False
             Dim RadekH As DataRow
             For Each RadekH In frmHlavni.DsTelSeznam1.Tables("TelData").Rows
                 Dim NalezenDIC As String = RadekH.Item("DIC").ToString
                 Dim NalezenNazev As String = RadekH.Item("Nazev").ToString
                 ' Same flow as the street search, applied to the DIC column.
                 If InStr(1, NalezenDIC, HledanDIC, CompareMethod.Text) Then
+                    NalezenoDIC = True
                     'format hrani
                     Dim NalezenyRadek As String
                     Dim NalezenyRadekN As String
@@ -540,7 +558,7 @@ Public Class Seznam
                               MsgBoxStyle.YesNo, "Nalezená karta") = MsgBoxResult.No Then Exit Sub
                 End If
             Next
-            MsgBox("Bohužel text nenalezen", MsgBoxStyle.Exclamation, "Politování")
+            If Not NalezenoDIC Then MsgBox("Bohužel text nenalezen", MsgBoxStyle.Exclamation, "Politování")
         End If
     End Sub
     '############################################################################################

@@ -112,6 +112,7 @@ Public Class Kontakty
         Dim zpravy = String.Join("|", Program.Zpravy.Skip(pred))
         Assert.Contains("Nalezená karta: Byla nalezena karta osoby/firmy s názvem  :" & vbCrLf & "                  Firma Delta s.r.o.", zpravy)
         Assert.Contains("Nalezená karta: Byla nalezena karta s telefonním čísle  :" & vbCrLf & "                  910000006" & vbCrLf & "Patřící osobě/firmě " & vbCrLf & "                  Firma Delta s.r.o.", zpravy)
+        Assert.DoesNotContain("Politování", zpravy)
     End Sub
 
     <Fact>
