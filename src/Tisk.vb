@@ -37,7 +37,9 @@ Public Class Tisk
     ''' <summary>
     ''' These fields keep their values between PrintPage calls. cA, cB, cD and cE hold the index of
     ''' the next private, business, free and unmatched row to print, so each new page resumes where
-    ''' the last one stopped.
+    ''' the last one stopped. cF is 1 once the private list runs on to another page, 2 after the
+    ''' private totals and 3 after the business totals; a list's heading is drawn again on the
+    ''' pages it runs on to, never after its totals.
     ''' </summary>
     Dim cA As Integer = 0
     Dim cB As Integer = 0
@@ -152,6 +154,7 @@ Public Class Tisk
         Dim TitleFont As New System.Drawing.Font("Comic SantcMS", 12, FontStyle.Bold)
         Dim PrintColor As Color = Color.Black
         Dim MyPen As System.Drawing.Pen = New System.Drawing.Pen(PrintColor, 2)
+        Try
 
         Dim Y As Integer
         Dim CenaCeleNazev As String
@@ -172,11 +175,11 @@ Public Class Tisk
             ' they start at 120 instead.
             B = 20
 
-            If cA = 0 Then
+            If cF = 0 Then
                 e.Graphics.DrawString("Rozúčtování hovorů", PrintFont, System.Drawing.Brushes.Black, 20, Posun)
             End If
 
-            If cB = 0 Then
+            If cF < 2 Then
                 e.Graphics.DrawString("Hovory soukromé", PrintFont, System.Drawing.Brushes.Black, 20, Posun + 30)
                 e.Graphics.DrawString("Datum volání", NormalFont, System.Drawing.Brushes.Black, 20, Posun + 60)
                 e.Graphics.DrawString("Volané číslo", NormalFont, System.Drawing.Brushes.Black, 120, Posun + 60)
@@ -218,6 +221,7 @@ Public Class Tisk
                     ' row. For example, starting from 0 with rows 0 to 32 drawn, Y1 = 33 and cA =
                     ' 33.
                     cA = cA + Y1
+                    cF = 1
                     ' HasMorePages stays True, so the framework calls PrintPage again for the next
                     ' page.
                     Exit Sub
@@ -225,7 +229,8 @@ Public Class Tisk
             Next
             'Soukromé hovory - celkem jejich cena
 
-            If cB = 0 Then
+            If cF < 2 Then
+                cF = 2
                 e.Graphics.DrawString("Provolané minuty celkem :", PrintFont, System.Drawing.Brushes.Black, 20, B + 10)
                 e.Graphics.DrawString(Module1.frmRozuctovani.lblMinSk.Text, PrintFont, System.Drawing.Brushes.Black, 320, B + 10)
                 e.Graphics.DrawString("Cena za minuty celkem :", PrintFont, System.Drawing.Brushes.Black, 20, B + 30)
@@ -234,7 +239,7 @@ Public Class Tisk
                 B = B + 80
             End If
             'Služební hovory
-            If cD = 0 Then
+            If cF < 3 Then
                 e.Graphics.DrawString("Hovory služební", PrintFont, System.Drawing.Brushes.Black, 20, B + 30)
                 e.Graphics.DrawString("Datum volání", NormalFont, System.Drawing.Brushes.Black, 20, B + 60)
                 e.Graphics.DrawString("Volané číslo", NormalFont, System.Drawing.Brushes.Black, 120, B + 60)
@@ -270,7 +275,8 @@ Public Class Tisk
             Next
 
             'Služební hovory - celkem jejich cena
-            If cD = 0 Then
+            If cF < 3 Then
+                cF = 3
                 e.Graphics.DrawString("Provolané minuty celkem :", PrintFont, System.Drawing.Brushes.Black, 20, B + 10)
                 e.Graphics.DrawString(Module1.frmRozuctovani.lblMinSl.Text, PrintFont, System.Drawing.Brushes.Black, 320, B + 10)
                 e.Graphics.DrawString("Cena za minuty celkem :", PrintFont, System.Drawing.Brushes.Black, 20, B + 30)
@@ -616,9 +622,23 @@ Public Class Tisk
             e.Graphics.DrawString(Format(Fg1, "0.00 Kč"), NormalBoldFont, System.Drawing.Brushes.Black, 520, B + 800)
 
 
-            ' Ends the document. This is the only place where HasMorePages is set back to False.
+            ' Ends the document, with the counters back at the start for a print from the preview.
+            ' This is the only place where HasMorePages is set back to False.
+            cA = 0
+            cB = 0
+            cD = 0
+            cE = 0
+            cF = 0
+            PosledniStrana = False
             e.HasMorePages = False
             Exit Sub
         End If
+        Finally
+            PrintFont.Dispose()
+            NormalFont.Dispose()
+            NormalBoldFont.Dispose()
+            TitleFont.Dispose()
+            MyPen.Dispose()
+        End Try
     End Sub
 End Class
