@@ -174,6 +174,9 @@ Public Class Vypis
                 e.HasMorePages = True
 
                 A = A + x
+                fnt1.Dispose()
+                fnt2.Dispose()
+                Pen1.Dispose()
                 Exit Sub
             End If
         Next i
@@ -185,6 +188,10 @@ Public Class Vypis
         e.Graphics.DrawString(CStr(TisCena) & " Kč  /  " & CStr(SpojVse) & " Kč s DPH", fnt1, System.Drawing.Brushes.Black, 520, B + 30)
         e.Graphics.DrawString("Provolané minuty celkem :", fnt1, System.Drawing.Brushes.Black, 20, B + 60)
         e.Graphics.DrawString(TiskMinut, fnt1, System.Drawing.Brushes.Black, 520, B + 60)
+        fnt1.Dispose()
+        fnt2.Dispose()
+        Pen1.Dispose()
+        A = 0
         e.HasMorePages = False
     End Sub
 
