@@ -148,10 +148,10 @@ Public Class Tisk
             PaperSizeLandscape = Nothing
         End If
 
-        Dim PrintFont As New System.Drawing.Font("Comic SantcMS", 12)
-        Dim NormalFont As New System.Drawing.Font("Comic SantcMS", 10)
-        Dim NormalBoldFont As New System.Drawing.Font("Comic SantcMS", 11, FontStyle.Bold)
-        Dim TitleFont As New System.Drawing.Font("Comic SantcMS", 12, FontStyle.Bold)
+        Dim PrintFont As New System.Drawing.Font("Comic Sans MS", 12)
+        Dim NormalFont As New System.Drawing.Font("Comic Sans MS", 10)
+        Dim NormalBoldFont As New System.Drawing.Font("Comic Sans MS", 11, FontStyle.Bold)
+        Dim TitleFont As New System.Drawing.Font("Comic Sans MS", 12, FontStyle.Bold)
         Dim PrintColor As Color = Color.Black
         Dim MyPen As System.Drawing.Pen = New System.Drawing.Pen(PrintColor, 2)
         Try

@@ -128,8 +128,8 @@ Public Class Vypis
         End If
 
 
-        fnt1 = New Font("Comic SantcMS", 12)
-        fnt2 = New Font("Comic SantcMS", 10)
+        fnt1 = New Font("Comic Sans MS", 12)
+        fnt2 = New Font("Comic Sans MS", 10)
         Barva = Color.Black
         Pen1 = New Pen(Barva, 2)
         B = 100
