@@ -1,6 +1,6 @@
 Imports Telefon_Detail
 
-''' <summary>Jobs 12-15: the contacts of TelTabNew.mdb (add, list, view, edit, delete, search, duplicates).</summary>
+''' <summary>The contacts of TelTabNew.mdb (add, list, view, edit, delete, search, duplicates).</summary>
 Public Class Kontakty
     Public Sub New()
         Program.Spust()

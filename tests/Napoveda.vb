@@ -1,6 +1,6 @@
 Imports Telefon_Detail
 
-''' <summary>Job 25: the help and the About window of the menu Nápověda.</summary>
+''' <summary>The help and the About window of the menu Nápověda.</summary>
 Public Class NapovedaAOProgramu
     Public Sub New()
         Program.Spust()

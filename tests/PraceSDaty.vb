@@ -4,7 +4,7 @@ Imports Mono.Data.Sqlite
 Imports Telefon_Detail
 
 ''' <summary>
-''' Jobs 20-22 (Práce s daty): backup, restore, the version-10 import and its undo; the backup
+''' Práce s daty: backup, restore, the version-10 import and its undo; the backup
 ''' first, on the files of a new install.
 ''' </summary>
 <TestCaseOrderer("Telefon_Detail.Tests.Poradi", "Tests")>

@@ -3,7 +3,7 @@ Imports System.Text
 Imports Telefon_Detail
 
 ''' <summary>
-''' Job 23: the registration request sent on-line (to the SMTP stand-in of stubs/services, which
+''' The registration request sent on-line (to the SMTP stand-in of stubs/services, which
 ''' logs to /tmp/smtp-stand-in.log) or saved into a folder, its field checks, and entering the key.
 ''' </summary>
 Public Class Registrovani

@@ -3,7 +3,7 @@ Imports System.Threading
 Imports Mono.Data.Sqlite
 Imports Telefon_Detail
 
-''' <summary>Jobs 1 and 19: the start of a new install and the billing days.</summary>
+''' <summary>The start of a new install and the billing days.</summary>
 Public Class Start
     Public Sub New()
         Program.Spust()
@@ -49,7 +49,7 @@ Public Class Start
 End Class
 
 ''' <summary>
-''' Job 24: "Konec progarmu", the main window's close box and the statement window's "Konec
+''' "Konec progarmu", the main window's close box and the statement window's "Konec
 ''' programu" end the process; the first two save the settings. The program runs in a process of
 ''' its own, on a new install beside this run's: the runner started there with a step of
 ''' Podproces, which passes only if the process ends first.

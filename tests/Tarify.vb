@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Telefon_Detail
 
 ''' <summary>
-''' Jobs 16-18: the form Global (Globální nastavení > Nastavení tarifů) and the view Nastaveni.
+''' The form Global (Globální nastavení > Nastavení tarifů) and the view Nastaveni.
 ''' Each test puts Module1's settings back afterwards, for the tests of other classes.
 ''' </summary>
 Public Class Tarify

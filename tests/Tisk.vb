@@ -6,7 +6,7 @@ Imports System.Threading
 Imports Telefon_Detail
 
 ''' <summary>
-''' Jobs 9-10: printing the split report (frmTisk) and the call list (frmVypis's Tisk menu), only
+''' Printing the split report (frmTisk) and the call list (frmVypis's Tisk menu), only
 ''' when registered, on CUPS's PDF printer (stubs/services), for a Karneval statement loaded by
 ''' the program. Contacts of one business and one private number are put in the loaded directory
 ''' for the test's time; the third number is unmatched.
@@ -42,7 +42,7 @@ Public Class Tisk
     End Sub
 
     ''' <summary>
-    ''' Job 9: the split report opens behind the check; the page setup's landscape reaches the
+    ''' The split report opens behind the check; the page setup's landscape reaches the
     ''' preview (the lists break at 80% of the short side: 3 pages), and back in portrait a print
     ''' after the preview reaches the printer (2 pages: the lists, the summary).
     ''' </summary>
@@ -83,7 +83,7 @@ Public Class Tisk
     End Sub
 
     ''' <summary>
-    ''' Job 10: the call list prints on the printer, its right columns (Cena, Skuteč. délka) and
+    ''' The call list prints on the printer, its right columns (Cena, Skuteč. délka) and
     ''' totals too, and a preview after the print still renders its page.
     ''' </summary>
     <Fact>

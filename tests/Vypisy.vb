@@ -4,7 +4,7 @@ Imports System.Reflection
 Imports Telefon_Detail
 
 ''' <summary>
-''' Jobs 2-8 and 11: the six statement loaders of "Detailní výpisy", the split window and an
+''' The six statement loaders of "Detailní výpisy", the split window and an
 ''' unmatched number added to the contacts. Each statement has the same four calls: one of a
 ''' business contact, one of a private contact, a free line and a number not in the contacts.
 ''' </summary>
@@ -234,7 +234,7 @@ Public Class Vypisy
                       "15.03.2006|10:20:00|" & Beta & "|0:59:40|Místní|Nezobrazeno|30,00|1:00:00"}, v.Take(2))
     End Sub
 
-    ''' <summary>menu: 0-5, the loaders in the order of the jobs.</summary>
+    ''' <summary>menu: 0-5, the loaders mnNactiKVS, mnNactiKVN, mnNactiNV, mnNactiKarneval, mnUPCjdn, mnUPCbjdn.</summary>
     <Theory>
     <InlineData(0, "upc.csv", "Načítaný soubor není vyučtováním za celý měsíc nebo je poškozen !")>
     <InlineData(1, "upc.csv", "Načítaný soubor není vyučtováním za část měsíce nebo je poškozen !")>
