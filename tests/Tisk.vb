@@ -83,6 +83,37 @@ Public Class Tisk
     End Sub
 
     ''' <summary>
+    ''' Printed in landscape, the unmatched calls run on to a second page with their own heading
+    ''' again, while the business calls (before the empty free list) stay on the first.
+    ''' </summary>
+    <Fact>
+    Public Sub SestavaNaSirkuNeopakujeHotoveNadpisy()
+        Dim od = Date.Now
+        Registrovano = True
+        Try
+            NactiVypis(Sub(f)
+                           frmVypis.mnRozuctovani.PerformClick()
+                           frmVypis.Close()
+                       End Sub,
+                       Sub(f)
+                           Klikni(frmRozuctovani.LinkTisk2)
+                           f.Close()
+                       End Sub,
+                       Sub(f)
+                           Klikni(frmTisk.LLVzhled)
+                           Klikni(frmTisk.LLTisk)
+                           f.Close()
+                       End Sub,
+                       NaVysku(False),
+                       Sub(f) f.AcceptButton.PerformClick())
+        Finally
+            Registrovano = False
+        End Try
+        Dim text = Vytisknuto(od, 3)
+        Assert.Equal({1, 2}, {"Hovory služební", "Hovory nenalezené"}.Select(Function(s) Split(text, s).Length - 1))
+    End Sub
+
+    ''' <summary>
     ''' The call list prints on the printer, its right columns (Cena, Skuteč. délka) and
     ''' totals too, and a preview after the print still renders its page.
     ''' </summary>
