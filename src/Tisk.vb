@@ -54,16 +54,21 @@ Public Class Tisk
     ''' </summary>
     Dim PosledniStrana As Boolean
 
+    ''' <summary>Puts the counters back at the first row of the first list.</summary>
+    Private Sub NaZacatek()
+        cA = 0
+        cB = 0
+        cD = 0
+        cE = 0
+        cF = 0
+        PosledniStrana = False
+    End Sub
+
     Private Sub LLNahled_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LLNahled.LinkClicked
         Try
             ' The counters must be reset before each run. Otherwise a second preview or print
             ' would resume from where the previous run ended and skip rows.
-            cA = 0
-            cB = 0
-            cD = 0
-            cE = 0
-            cF = 0
-            PosledniStrana = False
+            NaZacatek()
             ' Apply the settings from page setup to this run.
             PrintDocument1.DefaultPageSettings = PrintPageSettings
             PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' Mono leaves the last preview's or print's controller on the document
@@ -78,12 +83,7 @@ Public Class Tisk
     Private Sub LLTisk_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LLTisk.LinkClicked
         Try
             ' Same reset as for the preview, for the same reason.
-            cA = 0
-            cB = 0
-            cD = 0
-            cE = 0
-            cF = 0
-            PosledniStrana = False
+            NaZacatek()
             PrintDocument1.DefaultPageSettings = PrintPageSettings
             PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' Mono leaves the last preview's or print's controller on the document
             PrintDialog1.Document = PrintDocument1
@@ -624,12 +624,7 @@ Public Class Tisk
 
             ' Ends the document, with the counters back at the start for a print from the preview.
             ' This is the only place where HasMorePages is set back to False.
-            cA = 0
-            cB = 0
-            cD = 0
-            cE = 0
-            cF = 0
-            PosledniStrana = False
+            NaZacatek()
             e.HasMorePages = False
             Exit Sub
         End If
