@@ -69,6 +69,7 @@ Public Class Adresar
         ' previous location in place.
         Directory.SetCurrentDirectory(drive)
         Me.Text = System.IO.Directory.GetCurrentDirectory()
+        ShowFilesInFolder()
     End Sub
 
     Public Sub ShowFilesInFolder()
@@ -88,23 +89,32 @@ Public Class Adresar
         Dim eachFolder As String
         Dim dir As DirectoryInfo
 
-        Select Case FoldersList.Text
-            Case ""
-                MsgBox("Please select a folder to expand")
-                Exit Sub
-
-            Case ".."
-                Directory.SetCurrentDirectory("..")
-                Me.Text = System.IO.Directory.GetCurrentDirectory()
-            Case Else
-
-                Directory.SetCurrentDirectory(Path.Combine(Directory.GetCurrentDirectory, FoldersList.Text))
-                Me.Text = System.IO.Directory.GetCurrentDirectory()
-        End Select
-
         ' The name is read here because the list is cleared below.
         Dim curFolder As String = FoldersList.Text
-        folders = Directory.GetDirectories(Directory.GetCurrentDirectory)
+        Dim Puvodni As String = Directory.GetCurrentDirectory
+        Try
+            Select Case FoldersList.Text
+                Case ""
+                    MsgBox("Please select a folder to expand")
+                    Exit Sub
+
+                Case ".."
+                    Directory.SetCurrentDirectory("..")
+                    Me.Text = System.IO.Directory.GetCurrentDirectory()
+                Case Else
+
+                    Directory.SetCurrentDirectory(Path.Combine(Directory.GetCurrentDirectory, FoldersList.Text))
+                    Me.Text = System.IO.Directory.GetCurrentDirectory()
+            End Select
+
+            folders = Directory.GetDirectories(Directory.GetCurrentDirectory)
+        Catch ex As Exception
+            ' A folder that can't be opened or listed is left for the one whose list is shown.
+            MsgBox(ex.Message)
+            Directory.SetCurrentDirectory(Puvodni)
+            Me.Text = Puvodni
+            Exit Sub
+        End Try
 
         FoldersList.Items.Clear()
 
@@ -202,6 +212,7 @@ Public Class Adresar
 
     Private Sub DrivesList_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DrivesList.SelectedIndexChanged
         'This Method is used display all the folders within a drive when the drive is selected
+        If DrivesList.SelectedIndex < 0 Then Exit Sub
         ShowFoldersInDrive(DrivesList.Text)
         TextBox1.Text = Me.Text
     End Sub
@@ -211,9 +222,10 @@ Public Class Adresar
     End Sub
 
     Protected Overrides Sub OnDeactivate(ByVal e As EventArgs)
-        ' Deactivation replaces the path in the title and empties the folders, so browsing resumes
-        ' from the drive list.
+        ' Deactivation replaces the path in the title, empties the folders and clears the drive
+        ' choice, so browsing resumes from the drive list, with the same drive too.
         Me.Text = "Výběr adresáře"
         FoldersList.Items.Clear()
+        DrivesList.SelectedIndex = -1
     End Sub
 End Class
